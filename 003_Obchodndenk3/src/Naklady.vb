@@ -1,0 +1,57 @@
+Public Class Naklady
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Naklady_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim x As Integer = 0
+        Dim total_zisk As Double = 0
+        Dim y As Double = 0
+        Dim komise As Double = 0
+        Dim a As Double = 0
+        Dim swap As Double = 0
+        Dim c As Double = 0
+        ' The last grid row is left out of both the sums and the divisor for the averages. With
+        ' exactly one row, pocet is 0 and the averages divide by zero, showing NaN.
+        Dim pocet As Double = Main.DataGridView1.Rows.Count - 1
+        Do Until x = pocet
+            Try
+                If Main.DataGridView1.Rows(x).Cells(21).Value.ToString <> "" Then
+                    y = Main.DataGridView1.Rows(x).Cells(21).Value
+                Else
+                    y = 0
+                End If
+                If Main.DataGridView1.Rows(x).Cells(18).Value.ToString <> "" Then
+                    a = Main.DataGridView1.Rows(x).Cells(18).Value.ToString
+                Else
+                    a = 0
+                End If
+                If Main.DataGridView1.Rows(x).Cells(19).Value.ToString <> "" Then
+                    c = Main.DataGridView1.Rows(x).Cells(19).Value.ToString
+                Else
+                    c = 0
+                End If
+            Catch
+            End Try
+            total_zisk = total_zisk + y
+            komise = komise + a
+            swap = swap + c
+            x = x + 1
+        Loop
+
+
+        Label_zisk.Text = "Celkový zisk + swap + komise: " & total_zisk & " " & mena
+        Label_komise.Text = "Celková komise: " & komise & " " & mena
+        Label_swap.Text = "Celkový swap: " & swap & " " & mena
+        Label_swapkomise.Text = "Celkový swap + komise: " & komise + swap & " " & mena
+        ' Only the averages are rounded to two decimals. Totals print at full Double precision.
+        Label_komise_p.Text = "Průměrná komise: " & Math.Round(komise / pocet, 2) & " " & mena
+        Label_swap_p.Text = "Průměrný swap: " & Math.Round(swap / pocet, 2) & " " & mena
+        Label_swapkomise_p.Text = "Průměrný swap + komise: " & Math.Round((komise + swap) / pocet, 2) & " " & mena
+        ' Column 21 already includes swap and commission, so both are subtracted back out: 100 - 5
+        ' - 2 = 93.
+        Label_zisk_v_hrubim.Text = "Celkový zisk (bez nákladů): " & total_zisk - komise - swap & " " & mena
+
+    End Sub
+End Class
