@@ -909,6 +909,10 @@ Module Module_Main
         Main.Label_prumermfe.Text = "Průměr MFE: " & Math.Round(MFE_scitani / MFE_pocet_obchodu, 5) & " pips"
         Main.Label_statistiky_prumermae.Text = Main.Label_prumermae.Text
         Main.Label_statistiky_prumermfe.Text = Main.Label_prumermfe.Text
+        Main.Label_medianmfe.Text = "Medián MFE: " & Median(MFE_median)
+        Main.Label_medianmae.Text = "Medián MAE: " & Median(MAE_median)
+        Main.Label_statistiky_medianmfe.Text = Main.Label_medianmfe.Text
+        Main.Label_statistiky_medianmae.Text = Main.Label_medianmae.Text
 
         Main.Label_statistiky_nejvetsiDD.Text = "Největší DD: " & DDztrata
         Main.Label_statistiky_nejvetsiDDztrata.Text = "Největší DD: " & Math.Round(DU, 2) & " " & mena_hodnota
@@ -993,6 +997,28 @@ Module Module_Main
         Dim label_instrument = DirectCast(sender, Label)
         Filtrovat_jednotlive(Main.ToolStripProgressBar_loading, 3, label_instrument.Tag)
         Main.TabControl_hlavni.SelectedIndex = 1
+    End Sub
+
+    ''' <summary>
+    ''' Shows only the loaded rows whose column equals the value, without regard to case, and
+    ''' recomputes the statistics from them.
+    ''' </summary>
+    Public Sub Filtrovat_jednotlive(ProgressBarToUse As ToolStripProgressBar, sloupec As Integer, hodnota As String)
+        ProgressBarToUse.Value = 5
+        Dim cislo_radku As Integer = Main.DataGridView1.Rows.Count - 1
+        For i As Integer = 0 To cislo_radku Step 1
+            Main.DataGridView1.Rows(i).Visible = True
+            If Not String.Equals(CStr(Main.DataGridView1.Rows(i).Cells(sloupec).Value), hodnota, StringComparison.CurrentCultureIgnoreCase) Then
+                Try
+                    Main.DataGridView1.Rows(i).Visible = False
+                Catch
+                End Try
+            End If
+            ProgressBarToUse.Value = Math.Max(5, CInt(i / Math.Max(cislo_radku, 1) * 100))
+        Next
+        main_barva_scitani_ceny()
+        Main.VymazathledáníToolStripMenuItem.Enabled = True
+        ProgressBarToUse.Value = 0
     End Sub
 
     ''' <summary>
@@ -1350,6 +1376,41 @@ Module Module_Main
 
         ProgressBarToUse.Value = 0
         ProgressBarToUse = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' Median of a list joined with "|" such as MFE_median. The first element is the reset value
+    ''' and is skipped. An empty list gives NaN, like the averages.
+    ''' </summary>
+    Public Function Median(seznam As String) As Double
+        Dim hodnoty As Double() = seznam.Split("|"c).Skip(1).Select(Function(x) CDbl(x)).OrderBy(Function(x) x).ToArray
+        If hodnoty.Length = 0 Then Return Double.NaN
+        Return Math.Round((hodnoty((hodnoty.Length - 1) \ 2) + hodnoty(hodnoty.Length \ 2)) / 2, 5)
+    End Function
+
+    ''' <summary>
+    ''' Commands of the open database's Skripty.od3, one a line, read when the database opens.
+    ''' </summary>
+    Public skripty As New List(Of String)
+
+    Public Sub Skripty_nacteni()
+        skripty.Clear()
+        If IO.File.Exists(aktualni_database_cesta & "/Skripty.od3") Then
+            skripty.AddRange(IO.File.ReadAllLines(aktualni_database_cesta & "/Skripty.od3", System.Text.Encoding.Default))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Runs each script line as if typed into the search box, after the rows are loaded.
+    ''' </summary>
+    Public Sub Skripty_po_nacteni_db()
+        If skripty.Count = 0 Then Exit Sub
+        Dim hledani As String = Main.HledatToolStripTextBox.Text
+        For Each skript In skripty
+            Main.HledatToolStripTextBox.Text = skript
+            Spustit_prikaz()
+        Next
+        Main.HledatToolStripTextBox.Text = hledani
     End Sub
 
 End Module

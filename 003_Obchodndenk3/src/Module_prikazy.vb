@@ -9,6 +9,41 @@ Module Module_prikazy
     ''' empty or reads as 0.
     ''' </summary>
     Public vynutit As Boolean = False
+
+    ''' <summary>
+    ''' Runs the command typed into the search box (or a script line put there). Returns False
+    ''' for any other text, which is then searched for. Commands that change cells or rows
+    ''' recompute the statistics.
+    ''' </summary>
+    Public Function Spustit_prikaz() As Boolean
+        Dim prikaz As String = Main.HledatToolStripTextBox.Text
+        If prikaz = "/calcall" Then
+            calcall()
+        ElseIf prikaz = "/calcrrr" Then
+            calcrrr()
+        ElseIf prikaz = "/calcz" Then
+            calcz()
+        ElseIf prikaz = "/calcpips" Then
+            calcpips()
+        ElseIf prikaz.StartsWith("/prefix ") Then
+            prefix()
+        ElseIf prikaz.StartsWith("/suffix ") Then
+            sufix()
+        ElseIf prikaz = "/invertovatfiltr" Then
+            invertovatfiltr(Main.ToolStripProgressBar_loading)
+        ElseIf prikaz = "/passview" Then
+            passview()
+            Return True
+        ElseIf prikaz = "/vynutit" Then
+            vynutit = Not vynutit
+            MsgBox("Vynutit přepočet: " & If(vynutit, "zapnuto", "vypnuto"), MsgBoxStyle.Information)
+            Return True
+        Else
+            Return False
+        End If
+        main_barva_scitani_ceny()
+        Return True
+    End Function
     Public Sub calcall()
         Dim stavuctu As Double
         ' The running balance starts at stav_uctu minus zisk. Each row's cell 21 is added after
