@@ -37,7 +37,7 @@ Public Class Stavovy_radek
                     ' label.
                     Main.Timer_stavbaterie.Enabled = ListBox1.GetItemChecked(i)
                 End If
-                If ListBox1.Items(i).StartsWith("Počet položek:") = True Then
+                If ListBox1.Items(i).StartsWith("Počet obchodů:") = True Then
                     writeIni(aktualni_database_cesta & "/Database.od3", "Stavovy_radek", "ToolStripStatusLabel_pocetpolozek", i)
                 Main.FlowLayoutPanel1.Controls.SetChildIndex(Main.ToolStripStatusLabel_pocetpolozek, i)
                 writeIni(aktualni_database_cesta & "/Database.od3", "Stavovy_radek", "ToolStripStatusLabel_pocetpolozek_visible", ListBox1.GetItemChecked(i))
