@@ -789,7 +789,7 @@ Module Module_Main
         'zjisteni casovych ramcu
 
         soucet_vkladu_a_vyberu = celkove_vkladu + celkove_vyberu
-        puvodni_velikost_uctu = puvodni_velikost_uctu + soucet_vkladu_a_vyberu
+        Dim velikost_uctu As Double = puvodni_velikost_uctu + soucet_vkladu_a_vyberu
 
         'statistiky grid view
         PrumerneRRR = Math.Round(obchody_celkoveRRR / obchody_celkove_ziskove_RRR, 2)
@@ -799,8 +799,8 @@ Module Module_Main
         ' scitani_ceny also holds BE and zero results, while the divisor counts only wins and
         ' losses.
         prumerny_zisk = Math.Round(scitani_ceny / (ziskove_obchody + ztratove_obchody), 2)
-        ' puvodni_velikost_uctu already includes the deposit and withdrawal totals added above.
-        stav_uctu = Math.Round(scitani_ceny, 2) + puvodni_velikost_uctu
+        ' velikost_uctu is the starting balance with the deposit and withdrawal totals added above.
+        stav_uctu = Math.Round(scitani_ceny, 2) + velikost_uctu
         zisk = Math.Round(scitani_ceny, 2)
         'statistiky grid view
 
@@ -837,7 +837,7 @@ Module Module_Main
 
 
         'naplneni statusstriplabel1
-        Main.ToolStripStatusLabel_zhodnoceni.Text = "Zhodnocení: " & Math.Round(scitani_ceny / puvodni_velikost_uctu * 100, 2) & " %"
+        Main.ToolStripStatusLabel_zhodnoceni.Text = "Zhodnocení: " & Math.Round(scitani_ceny / velikost_uctu * 100, 2) & " %"
         Main.ToolStripStatusLabel_pocetvkladu.Text = "Počet vkladů: " & pocet_vkladu + 1
         Main.ToolStripStatusLabel_pocetvyberu.Text = "Počet výběrů: " & pocet_vyberu
         Main.ToolStripStatusLabel_vklady.Text = "Vklady: " & celkove_vkladu & " " & mena
@@ -1187,7 +1187,7 @@ Module Module_Main
         nezahrnovat_neziskove = CBool(ReadIni(aktualni_database_cesta & "/Database.od3", "Settings", "Neziskove_obchody", False))
         nezahrnovat_neziskove_minus = CDbl(ReadIni(aktualni_database_cesta & "/Database.od3", "Settings", "Neziskove_obchody_minus", -50))
         nezahrnovat_neziskove_plus = CDbl(ReadIni(aktualni_database_cesta & "/Database.od3", "Settings", "Neziskove_obchody_plus", 50))
-        ' Starting balance. main_barva_scitani_ceny adds deposits and withdrawals to it.
+        ' Starting balance. main_barva_scitani_ceny adds deposits and withdrawals to a copy of it.
         puvodni_velikost_uctu = CDbl(ReadIni(aktualni_database_cesta & "\Database.od3", "Settings", "Ucet", "0"))
         Vychozi_casovy_ramec_onoff = CBool(ReadIni(aktualni_database_cesta & "/Database.od3", "Grafy", "Vychozi_casovy_ramec", False))
         Vychozi_casovy_ramec = ReadIni(aktualni_database_cesta & "/Database.od3", "Grafy", "Casovy_ramec", "1 H")

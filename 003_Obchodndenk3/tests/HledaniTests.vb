@@ -49,12 +49,13 @@ Public Class HledaniTests
     <Fact>
     Public Sub PoradiSloupcuSeUloziAObnovi()
         Dim okno As Main = Otevrit(Vytvorit())
-        okno.DataGridView1.Columns(21).DisplayIndex = 0
-        okno.DataGridView1.Columns(21).DisplayIndex = 0
-        okno.DataGridView1.Columns(3).DisplayIndex = 0
+        Dim cesta As String = aktualni_database_cesta
+        okno.DataGridView1.Columns(21).DisplayIndex = 5
+        Dim poradi As Integer() = okno.DataGridView1.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.DisplayIndex).ToArray
 
-        Otevrit(aktualni_database_cesta)
-        Assert.Equal(0, okno.DataGridView1.Columns(3).DisplayIndex)
-        Assert.Equal(1, okno.DataGridView1.Columns(21).DisplayIndex)
+        Otevrit(Vytvorit())
+        Assert.NotEqual(poradi, okno.DataGridView1.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.DisplayIndex).ToArray)
+        Otevrit(cesta)
+        Assert.Equal(poradi, okno.DataGridView1.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.DisplayIndex).ToArray)
     End Sub
 End Class

@@ -54,9 +54,9 @@ Public Class PrikazyTests
         radky(2).Cells(14).Value = "16010"
         Prikaz("/calcpips")
 
-        Assert.Equal(60D, radky(0).Cells(17).Value)
-        Assert.Equal(50D, radky(1).Cells(17).Value)
-        Assert.Equal(9.5D, radky(2).Cells(17).Value)
+        Assert.Equal(60D, CDec(radky(0).Cells(17).Value))
+        Assert.Equal(50D, CDec(radky(1).Cells(17).Value))
+        Assert.Equal(9.5D, CDec(radky(2).Cells(17).Value))
     End Sub
 
     <Fact>
