@@ -307,8 +307,9 @@ Module Module_Main
             Main.SplitContainer1.SplitterDistance = 55
         End Try
 
-        For i = 0 To Main.FlowLayoutPanel1.Controls.Count - 1
-            Dim ovladac = Main.FlowLayoutPanel1.Controls(Main.FlowLayoutPanel1.Controls(i).Name)
+        ' The labels are placed in the order of their stored positions, so each move leaves the ones
+        ' already placed above it where they are.
+        For Each ovladac As Control In Main.FlowLayoutPanel1.Controls.Cast(Of Control).OrderBy(Function(c) CInt(ReadIni(aktualni_database_cesta & "/Database.od3", "Stavovy_radek", c.Name, Main.FlowLayoutPanel1.Controls.GetChildIndex(c)))).ToList
             ' A control with no stored position keeps its current child index.
             Dim ControlIndex As Integer = ReadIni(aktualni_database_cesta & "/Database.od3", "Stavovy_radek", ovladac.Name, Main.FlowLayoutPanel1.Controls.GetChildIndex(ovladac))
             Main.FlowLayoutPanel1.Controls.SetChildIndex(ovladac, ControlIndex)

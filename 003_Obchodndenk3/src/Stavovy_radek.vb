@@ -141,8 +141,9 @@ Public Class Stavovy_radek
                 End If
             Next
 
-            ' Disposing closes the dialog once every row has been saved and applied.
-            Me.Dispose()
+            ' The dialog closes once every row has been saved and applied (disposing it here leaves
+            ' the main window disabled under Mono).
+            Me.Close()
     End Sub
 
 
@@ -154,14 +155,16 @@ Public Class Stavovy_radek
         Try
             If ListBox1.SelectedIndex > 0 Then
                 Dim vybrana_polozka As Integer = ListBox1.SelectedIndex - 1 'Předešlá položka, kam se chceme přesunou
-                ' This relies on the selection following the original item when a copy is inserted
-                ' above it. Example: with row 3 selected, the copy goes to 2 and the original,
-                ' still selected, is now at 4.
+                ' The copy goes in above the previous row, so the original is then two places
+                ' below it. Example: with row 3 selected, the copy goes to 2 and the original is
+                ' now at 4. (Mono does not move the selection along with the original.)
+                Dim zaskrtnuto As Boolean = ListBox1.GetItemChecked(ListBox1.SelectedIndex)
                 ListBox1.Items.Insert(vybrana_polozka, ListBox1.SelectedItem)
-                ' The checked state is not carried by Insert, so it is copied from the original
-                ' onto the new row.
-                ListBox1.SetItemChecked(vybrana_polozka, ListBox1.GetItemChecked(ListBox1.SelectedIndex))
-                ListBox1.Items.RemoveAt(ListBox1.SelectedIndex) 'Vybraný položka je stejná jako ta kterou jsme vkládali až o jedno místo výše, takže se smaže ta co už nepotřebujeme a nastavíme o jedno místo v seznamu v seznamu výše
+                ListBox1.Items.RemoveAt(vybrana_polozka + 2) 'Vybraný položka je stejná jako ta kterou jsme vkládali až o jedno místo výše, takže se smaže ta co už nepotřebujeme a nastavíme o jedno místo v seznamu v seznamu výše
+                ' The checked state is not carried by Insert, so the original's is set on the new
+                ' row once the original is gone (Mono keeps ticks per item, and removing the
+                ' original would clear the copy's).
+                ListBox1.SetItemChecked(vybrana_polozka, zaskrtnuto)
                 ListBox1.SelectedIndex = vybrana_polozka
             End If
         Catch
@@ -179,10 +182,11 @@ Public Class Stavovy_radek
                 ' Example: with row 2 selected, the copy goes to 4, the original at 2 is removed,
                 ' and the copy ends at 3.
                 Dim vybrana_polozka As Integer = ListBox1.SelectedIndex + 2 'Další položka, kam se chceme přesunout
+                Dim zaskrtnuto As Boolean = ListBox1.GetItemChecked(ListBox1.SelectedIndex)
                 ListBox1.Items.Insert(vybrana_polozka, ListBox1.SelectedItem)
-                ListBox1.SetItemChecked(vybrana_polozka, ListBox1.GetItemChecked(ListBox1.SelectedIndex))
                 ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
                 ' Removing the original shifts the copy up by one, hence the minus one.
+                ListBox1.SetItemChecked(vybrana_polozka - 1, zaskrtnuto)
                 ListBox1.SelectedIndex = vybrana_polozka - 1
             End If
         Catch
