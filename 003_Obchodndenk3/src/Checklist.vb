@@ -204,7 +204,7 @@ Public Class Checklist
             If CheckedListBox1.SelectedIndex > 0 Then
                 Dim index As Integer = CheckedListBox1.SelectedIndex - 1
                 CheckedListBox1.Items.Insert(index, CheckedListBox1.SelectedItem)
-                CheckedListBox1.Items.RemoveAt(CheckedListBox1.SelectedIndex)
+                CheckedListBox1.Items.RemoveAt(index + 2)
                 CheckedListBox1.SelectedIndex = index
             End If
         Catch
@@ -259,7 +259,7 @@ Public Class Checklist
             If ListBox1.SelectedIndex > 0 Then
                 Dim index As Integer = ListBox1.SelectedIndex - 1
                 ListBox1.Items.Insert(index, ListBox1.SelectedItem)
-                ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
+                ListBox1.Items.RemoveAt(index + 2)
                 ListBox1.SelectedIndex = index
             End If
         Catch
