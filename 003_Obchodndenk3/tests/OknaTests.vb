@@ -1,0 +1,163 @@
+Public Class OknaTests
+
+    ''' <summary>
+    ''' Runs a form's private handler or routine; a handler with no arguments given gets (Nothing, EventArgs.Empty).
+    ''' </summary>
+    Private Shared Sub Spustit(okno As Object, nazev As String, ParamArray argumenty As Object())
+        Dim metoda As MethodInfo = okno.GetType().GetMethod(nazev, BindingFlags.NonPublic Or BindingFlags.Instance)
+        If argumenty.Length = 0 AndAlso metoda.GetParameters().Length = 2 Then argumenty = {Nothing, EventArgs.Empty}
+        metoda.Invoke(okno, If(argumenty.Length = 0, Nothing, argumenty))
+    End Sub
+
+    <Fact>
+    Public Sub DetailyUkazeNahledAPepaVomackaSkrytouZalozku()
+        Dim cesta As String = Vytvorit()
+        writeIni(cesta & "/Database.od3", "1", "Tag", "Pepa Vomacka")
+        Otevrit(cesta)
+        Hlavni.DataGridView1.CurrentCell = Hlavni.DataGridView1(2, 0)
+        Nahled()
+
+        Dim okno As Form = Application.OpenForms("okno_nahled")
+        Try
+            Assert.Equal("EURUSD", okno.Text)
+            Assert.Contains("Výsledný zisk: 100 CZK", okno.Controls("FLP").Controls.Cast(Of Control).Select(Function(l) l.Text))
+            Assert.Same(Hlavni.TabPage_easteregg, Hlavni.TabControl_hlavni.SelectedTab)
+        Finally
+            okno.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A strategy "Breakout" with three items and the threshold 2, loaded and selected in a new Checklist.
+    ''' </summary>
+    Private Function Checklist_se_strategii() As Checklist
+        aktualni_database_cesta = Vytvorit()
+        Directory.CreateDirectory(aktualni_database_cesta & "/Checklist")
+        File.WriteAllLines(aktualni_database_cesta & "/Checklist/Strategie.od3", {"Breakout"})
+        File.WriteAllLines(aktualni_database_cesta & "/Checklist/Breakout.od3", {"Trend", "RRR nad 2", "Bez zprav"})
+        writeIni(aktualni_database_cesta & "/Checklist/Breakout_set.od3", "Checkbox", "Pocet_polozek", "2")
+        Dim okno As New Checklist
+        Spustit(okno, "Checklist_Load")
+        okno.ListBox1.SelectedIndex = 0
+        Spustit(okno, "listbox1click")
+        Return okno
+    End Function
+
+    <Fact>
+    Public Sub ChecklistPrahRozhodneOKNeboNeobchodovat()
+        Using okno As Checklist = Checklist_se_strategii()
+            okno.CheckedListBox1.SetItemChecked(2, True)
+            Spustit(okno, "kontrola_click")
+            Assert.Equal("Neobchodovat", okno.Label_stav.Text)
+
+            okno.CheckedListBox1.SetItemChecked(0, True)
+            Spustit(okno, "kontrola_click")
+            Assert.Equal("OK", okno.Label_stav.Text)
+            Assert.Equal("Zaškrtnuto: 2/3", okno.StatusLabel_zaskrtnuto.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ChecklistPosunNahoruNeztratiPolozku()
+        Using okno As Checklist = Checklist_se_strategii()
+            okno.CheckedListBox1.SelectedIndex = 2
+            Spustit(okno, "ToolStripButton_nahoru_Click")
+            Assert.Equal({"Trend", "Bez zprav", "RRR nad 2"}, File.ReadAllLines(aktualni_database_cesta & "/Checklist/Breakout.od3"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ChecklistSiPamatujeMistoOknaAVzdyNavrchu()
+        aktualni_database_cesta = Vytvorit()
+        Using prvni As New Checklist
+            prvni.Location = New Point(120, 40)
+            prvni.Size = New Size(500, 300)
+            prvni.CheckBox_vzdy_navrchu.Checked = True
+            Spustit(prvni, "Checklist_FormClosing", Nothing, New FormClosingEventArgs(CloseReason.UserClosing, False))
+        End Using
+        Using druhe As New Checklist
+            Spustit(druhe, "Checklist_Load")
+            Assert.Equal(New Point(120, 40), druhe.Location)
+            Assert.Equal(New Size(500, 300), druhe.Size)
+            Assert.True(druhe.TopMost)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NakladySectouRadkyDeniku()
+        Otevrit(Vytvorit())
+        Using okno As New Naklady
+            Spustit(okno, "Naklady_Load")
+            Assert.Equal("Celková komise: -10 CZK", okno.Label_komise.Text)
+            Assert.Equal("Celkový swap: -2 CZK", okno.Label_swap.Text)
+            Assert.Equal("Průměrná komise: -2,5 CZK", okno.Label_komise_p.Text)
+            Assert.Equal("Celkový zisk + swap + komise: 1050 CZK", okno.Label_zisk.Text)
+            Assert.Equal("Celkový zisk (bez nákladů): 1062 CZK", okno.Label_zisk_v_hrubim.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StatistikaZiskuPodleRozmeziADneVTydnu()
+        Otevrit(Vytvorit())
+        Using okno As New Statistika_zisku_v_casovem_rozmezi
+            Spustit(okno, "Zisk_za_cas_form_Load")
+            okno.ComboBox_vypocet.SelectedIndex = 1
+            okno.DateTimePicker1.Value = #3/16/2024#
+            okno.DateTimePicker2.Value = #3/31/2024#
+            Spustit(okno, "Button1_Click")
+            Assert.Equal({-80.0, -50.0}, okno.Chart1.Series(0).Points.Select(Function(b) b.YValues(0)).ToArray)
+            Assert.Equal({"2", "5"}, ZobrazeneRadky())
+
+            okno.ComboBox_dny_vypocet.SelectedIndex = 1
+            okno.ComboBox_dny.SelectedIndex = 5
+            Spustit(okno, "Button_dny_Click")
+            Assert.Equal({100.0}, okno.Chart1.Series(0).Points.Select(Function(b) b.YValues(0)).ToArray)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StavovyRadekUloziPoradiAViditelnostANacteniJeObnovi()
+        Dim cesta As String = Vytvorit()
+        Otevrit(cesta)
+        Dim panel As Control.ControlCollection = Hlavni.FlowLayoutPanel1.Controls
+        Dim okno As New Stavovy_radek
+        For Each stitek As Control In panel
+            okno.ListBox1.Items.Add(stitek.Text, stitek IsNot Hlavni.ToolStripStatusLabel_pocetpolozek AndAlso stitek IsNot Hlavni.ToolStripStatusLabel_cas)
+        Next
+        okno.ListBox1.SelectedIndex = panel.GetChildIndex(Hlavni.ToolStripStatusLabel_stavuctu)
+        Spustit(okno, "Button_up_Click")
+        okno.ListBox1.SelectedIndex = panel.GetChildIndex(Hlavni.ToolStripStatusLabel_stavbaterie)
+        Spustit(okno, "Button_down_Click")
+        Dim poradi As String() = okno.ListBox1.Items.Cast(Of String).ToArray
+        Spustit(okno, "Button_ok_Click")
+
+        Dim ini As String = cesta & "/Database.od3"
+        Assert.Equal("False", ReadIni(ini, "Stavovy_radek", "ToolStripStatusLabel_pocetpolozek_visible", ""))
+        Assert.Equal("True", ReadIni(ini, "Stavovy_radek", "ToolStripStatusLabel_stavuctu_visible", ""))
+        Assert.Equal("True", ReadIni(ini, "Stavovy_radek", "ToolStripStatusLabel_stavbaterie_visible", ""))
+
+        For Each stitek As Control In panel.Cast(Of Control).ToList
+            panel.SetChildIndex(stitek, 0)
+        Next
+        Hlavni.Timer_cas.Enabled = True
+        Nacist_stavovy_radek()
+        Assert.Equal(poradi, panel.Cast(Of Control).Select(Function(s) s.Text).ToArray)
+        Assert.False(Hlavni.Timer_cas.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub TabulkaVlozeDoEditoruZadanyPocetRadku()
+        Using okno As New Tabulka
+            Hlavni.RichTextBox_editor.Clear()
+            okno.NumericUpDown_radky.Value = 4
+            Spustit(okno, "Button_OK_Click")
+            Assert.Equal(4, Hlavni.RichTextBox_editor.Text.Count(Function(z) z = vbLf))
+
+            Hlavni.RichTextBox_editor.Clear()
+            okno.TabControl1.SelectedTab = okno.TabPage_rekonstrukce
+            okno.NumericUpDown_r_radky.Value = 2
+            Spustit(okno, "Button_OK_Click")
+            Assert.Equal(2, Hlavni.RichTextBox_editor.Text.Count(Function(z) z = vbLf))
+        End Using
+    End Sub
+End Class
