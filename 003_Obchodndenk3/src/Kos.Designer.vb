@@ -60,8 +60,8 @@ Partial Class Kos
         Me.DataGridViewTextBoxColumn35 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn36 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn37 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.BuySell_column = New System.Windows.Forms.DataGridViewImageColumn()
-        Me.Flag_Column = New System.Windows.Forms.DataGridViewImageColumn()
+        Me.BuySell_column = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Flag_Column = New System.Windows.Forms.DataGridViewTextBoxColumn()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -304,19 +304,15 @@ Partial Class Kos
         '
         'BuySell_column
         '
-        Me.BuySell_column.DefaultCellStyle.NullValue = Nothing
-        Me.BuySell_column.HeaderText = ""
+        Me.BuySell_column.HeaderText = "Buy/Sell"
         Me.BuySell_column.Name = "BuySell_column"
         Me.BuySell_column.ReadOnly = True
-        Me.BuySell_column.Width = 20
         '
         'Flag_Column
         '
-        Me.Flag_Column.DefaultCellStyle.NullValue = Nothing
-        Me.Flag_Column.HeaderText = ""
+        Me.Flag_Column.HeaderText = "Vlajka"
         Me.Flag_Column.Name = "Flag_Column"
         Me.Flag_Column.ReadOnly = True
-        Me.Flag_Column.Width = 20
         '
         'Kos
         '
@@ -371,6 +367,6 @@ Partial Class Kos
     Friend WithEvents DataGridViewTextBoxColumn35 As DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn36 As DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn37 As DataGridViewTextBoxColumn
-    Friend WithEvents BuySell_column As DataGridViewImageColumn
-    Friend WithEvents Flag_Column As DataGridViewImageColumn
+    Friend WithEvents BuySell_column As DataGridViewTextBoxColumn
+    Friend WithEvents Flag_Column As DataGridViewTextBoxColumn
 End Class
