@@ -134,8 +134,8 @@ Partial Public Class Kalkulator
 
     Private Sub prevod_R()
         Dim jednoR As Decimal = NumericUpDown_prevod_R_jednoR.Value
-        TextBox_prevod_R_vysledek1.Text = Math.Round(NumericUpDown_prevod_R_pocetR.Value * jednoR, 2)
-        TextBox_prevod_R_vysledek2.Text = If(jednoR = 0, "", CStr(Math.Round(NumericUpDown_prevod_R_castka.Value / jednoR, 2)))
+        TextBox_prevod_R_vysledek1.Text = Math.Round(CDbl(NumericUpDown_prevod_R_pocetR.Value * jednoR), 2)
+        TextBox_prevod_R_vysledek2.Text = If(jednoR = 0, "", CStr(Math.Round(CDbl(NumericUpDown_prevod_R_castka.Value / jednoR), 2)))
     End Sub
 
     'Kelly
@@ -155,7 +155,7 @@ Partial Public Class Kalkulator
     Private Sub vypocet_kelly()
         Dim uspesnost As Decimal = TextBox1_kelly_uspesnost.Value / 100
         Dim rrr As Decimal = TextBox_kelly_prumerneRRR.Value
-        TextBox2_kelly.Text = If(rrr = 0, "", CStr(Math.Round((uspesnost - (1 - uspesnost) / rrr) * 100, 2)))
+        TextBox2_kelly.Text = If(rrr = 0, "", CStr(Math.Round(CDbl((uspesnost - (1 - uspesnost) / rrr) * 100), 2)))
     End Sub
 
     'Pivoty
@@ -255,7 +255,7 @@ Partial Public Class Kalkulator
 
     Private Sub vypocet_lotu()
         Dim jmenovatel As Decimal = Math.Abs(TextBox_ps_vstup.Value - TextBox_ps_sl.Value) * TextBox_ps_pocet_kontraktu.Value * TextBox_ps_kurz.Value
-        TextBox_ps_Lot.Text = If(jmenovatel = 0, "", CStr(Math.Round(TextBox_ps_risk.Value / jmenovatel, 2)))
+        TextBox_ps_Lot.Text = If(jmenovatel = 0, "", CStr(Math.Round(CDbl(TextBox_ps_risk.Value / jmenovatel), 2)))
     End Sub
 
     'Časová pásma
