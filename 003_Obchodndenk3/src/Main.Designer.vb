@@ -411,6 +411,7 @@ Partial Class Main
         '
         Me.HledatToolStripTextBox.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
         Me.HledatToolStripTextBox.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.CustomSource
+        Me.HledatToolStripTextBox.AutoSize = False
         Me.HledatToolStripTextBox.Size = New System.Drawing.Size(250, 25)
         Me.HledatToolStripTextBox.Text = "Hledat"
         Me.HledatToolStripTextBox.Name = "HledatToolStripTextBox"
