@@ -27,6 +27,29 @@ Public Class OknaTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub GrafZapiseStrankuSeSymbolemAIntervalem()
+        ' Otevrit_graf reads Graphs.od3 and writes Graph.htm beside the program, which under the test
+        ' host is the host's folder: the symbol list is put there for this test and both are removed.
+        Dim symboly As String = Path.Combine(Application.StartupPath, "Graphs.od3")
+        Dim stranka As String = Path.Combine(Application.StartupPath, "Graph.htm")
+        File.Copy(Path.Combine(Path.GetDirectoryName(GetType(OknaTests).Assembly.Location), "Graphs.od3"), symboly, True)
+        Try
+            Otevrit(Vytvorit())
+            Hlavni.DataGridView1.CurrentCell = Hlavni.DataGridView1(1, 1)
+            Otevrit_graf()
+
+            Dim obsah As String = File.ReadAllText(stranka)
+            Assert.Contains("""symbol"": ""FX:USDJPY""", obsah)
+            Assert.Contains("""interval"": ""240""", obsah)
+            Assert.Same(Hlavni.TabPage_graph, Hlavni.TabControl_hlavni.SelectedTab)
+            Assert.EndsWith("Graph.htm", Hlavni.ChromiumWebBrowser_graph.Address)
+        Finally
+            File.Delete(symboly)
+            File.Delete(stranka)
+        End Try
+    End Sub
+
     ''' <summary>
     ''' A strategy "Breakout" with three items and the threshold 2, loaded and selected in a new Checklist.
     ''' </summary>
