@@ -1,5 +1,3 @@
-Imports System.IO
-
 Public Class Otevrit
 
     Private Sub Otevrit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
