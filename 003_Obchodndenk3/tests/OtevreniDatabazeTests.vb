@@ -14,7 +14,7 @@ Public Class OtevreniDatabazeTests
         Assert.Equal("Medián MFE: 0,008", okno.Label_medianmfe.Text)
         Assert.Equal("Medián MAE: -0,002", okno.Label_statistiky_medianmae.Text)
         Assert.Equal("11050", ReadIni(cesta & "/Database.od3", "Settings", "Zustatek", ""))
-        Assert.Equal(Verze & " - " & Path.GetFileName(cesta), okno.Text)
+        Assert.Equal("Obchodní deník 3 - " & Path.GetFileName(cesta), okno.Text)
     End Sub
 
     <Fact>
