@@ -411,8 +411,8 @@ Partial Class Main
         '
         Me.HledatToolStripTextBox.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
         Me.HledatToolStripTextBox.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.CustomSource
-        Me.HledatToolStripTextBox.AutoSize = False
         Me.HledatToolStripTextBox.Size = New System.Drawing.Size(250, 25)
+        Me.HledatToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(250, 0)
         Me.HledatToolStripTextBox.Text = "Hledat"
         Me.HledatToolStripTextBox.Name = "HledatToolStripTextBox"
         '

@@ -322,10 +322,12 @@ Module Module_Main
     End Sub
 
     Public Sub Nacist_column_settingsINI_poradi()
-        For i = 0 To Main.DataGridView1.Columns.Count - 1
+        ' The columns are placed in the order of their stored positions, so each move leaves the
+        ' ones already placed before it where they are.
+        For Each sloupec As DataGridViewColumn In Main.DataGridView1.Columns.Cast(Of DataGridViewColumn).OrderBy(Function(c) CInt(ReadIni(aktualni_database_cesta & "/Database.od3", "Poradi_column", c.Index, c.Index))).ToList
             ' DisplayIndex must be below the column count, otherwise the setter throws. Columns
             ' without a stored key keep their own index.
-            Main.DataGridView1.Columns(i).DisplayIndex = CInt(ReadIni(aktualni_database_cesta & "/Database.od3", "Poradi_column", i, i))
+            sloupec.DisplayIndex = CInt(ReadIni(aktualni_database_cesta & "/Database.od3", "Poradi_column", sloupec.Index, sloupec.Index))
         Next
     End Sub
 
@@ -1123,11 +1125,11 @@ Module Module_Main
                             End Try
                         End If
                     ElseIf hledat_podminky = "<" Then
-                        ' Val reads only ".", so "<1,5" compares against 1, and "> 100" against
-                        ' 100 once the spaces are removed. The cell text is converted with the
+                        ' The decimal comma becomes "." for Val, so "<1,5" compares against 1,5, and
+                        ' "> 100" against 100 once the spaces are removed. The cell text is converted with the
                         ' current culture, and text that is not a number throws here outside the
                         ' Try.
-                        If Main.DataGridView1.Rows(i).Cells(sloupec_cislo).Value <= CDbl(Val(Main.HledatToolStripTextBox.Text.Remove(0, 1).Replace(" ", ""))) Then
+                        If Main.DataGridView1.Rows(i).Cells(sloupec_cislo).Value <= CDbl(Val(Main.HledatToolStripTextBox.Text.Remove(0, 1).Replace(" ", "").Replace(",", "."))) Then
                         Else
                             Try
                                 Main.DataGridView1.Rows(i).Visible = False
@@ -1135,7 +1137,7 @@ Module Module_Main
                             End Try
                         End If
                     ElseIf hledat_podminky = ">" Then
-                        If Main.DataGridView1.Rows(i).Cells(sloupec_cislo).Value >= CDbl(Val(Main.HledatToolStripTextBox.Text.Remove(0, 1).Replace(" ", ""))) Then
+                        If Main.DataGridView1.Rows(i).Cells(sloupec_cislo).Value >= CDbl(Val(Main.HledatToolStripTextBox.Text.Remove(0, 1).Replace(" ", "").Replace(",", "."))) Then
                         Else
                             Try
                                 Main.DataGridView1.Rows(i).Visible = False

@@ -9,6 +9,8 @@ Public Class HledaniTests
         Assert.Equal({"1"}, ZobrazeneRadky())
         Assert.Equal("Ziskové obchody: 1", okno.ToolStripStatusLabel_ziskoveobchody.Text)
         Assert.True(okno.VymazathledáníToolStripMenuItem.Enabled)
+        ' Mono lays the strip out by preferred size: the whole field must stay editable.
+        Assert.Equal(250, okno.HledatToolStripTextBox.GetPreferredSize(Size.Empty).Width)
     End Sub
 
     <Fact>
@@ -22,6 +24,18 @@ Public Class HledaniTests
         Otevrit(aktualni_database_cesta)
         sloupec_cislo = 21
         okno.HledatToolStripTextBox.Text = "<0"
+        filtr2(okno.ToolStripProgressBar_loading)
+        Assert.Equal({"2"}, ZobrazeneRadky())
+
+        ' Lot, the number written with a decimal comma.
+        Otevrit(aktualni_database_cesta)
+        sloupec_cislo = 15
+        okno.HledatToolStripTextBox.Text = ">1,5"
+        filtr2(okno.ToolStripProgressBar_loading)
+        Assert.Equal({"5"}, ZobrazeneRadky())
+        Otevrit(aktualni_database_cesta)
+        sloupec_cislo = 15
+        okno.HledatToolStripTextBox.Text = "<0,5"
         filtr2(okno.ToolStripProgressBar_loading)
         Assert.Equal({"2"}, ZobrazeneRadky())
     End Sub
@@ -48,14 +62,18 @@ Public Class HledaniTests
 
     <Fact>
     Public Sub PoradiSloupcuSeUloziAObnovi()
-        Dim okno As Main = Otevrit(Vytvorit())
-        Dim cesta As String = aktualni_database_cesta
-        okno.DataGridView1.Columns(21).DisplayIndex = 5
-        Dim poradi As Integer() = okno.DataGridView1.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.DisplayIndex).ToArray
+        ' Two columns moved: Výsledný zisk and Typ pokynu stored before Instrument and TF.
+        Dim cesta As String = Vytvorit()
+        Dim ulozene As Integer() = {0, 1, 2, 21, 5, 3, 4}.Concat(Enumerable.Range(6, 15)).Concat(Enumerable.Range(22, Hlavni.DataGridView1.Columns.Count - 22)).ToArray
+        For pozice = 0 To ulozene.Length - 1
+            writeIni(cesta & "/Database.od3", "Poradi_column", ulozene(pozice), pozice)
+        Next
+        Dim okno As Main = Otevrit(cesta)
+        Dim sloupce = okno.DataGridView1.Columns.Cast(Of DataGridViewColumn)
+        Assert.Equal(ulozene, sloupce.OrderBy(Function(c) c.DisplayIndex).Select(Function(c) c.Index).ToArray)
 
-        Otevrit(Vytvorit())
-        Assert.NotEqual(poradi, okno.DataGridView1.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.DisplayIndex).ToArray)
-        Otevrit(cesta)
-        Assert.Equal(poradi, okno.DataGridView1.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.DisplayIndex).ToArray)
+        ' Moving a column saves the position of every column.
+        okno.DataGridView1.Columns(30).DisplayIndex = 8
+        Assert.Equal(sloupce.Select(Function(c) CStr(c.DisplayIndex)).ToArray, sloupce.Select(Function(c) ReadIni(cesta & "/Database.od3", "Poradi_column", c.Index, "")).ToArray)
     End Sub
 End Class
