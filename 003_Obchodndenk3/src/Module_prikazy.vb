@@ -229,13 +229,15 @@ Module Module_prikazy
         Dim hledani As String = Main.HledatToolStripTextBox.Text.Substring(8)
         For radek = 0 To Main.DataGridView1.Rows.Count - 2
             Dim prefix As String = Main.DataGridView1.Rows.Item(radek).Cells(3).Value
-            ' There is no Try here: an instrument shorter than the prefix, or an empty cell, stops
-            ' the loop, and rows before it stay changed.
-            If prefix.Substring(0, hledani.Length) = hledani Then
-                Dim hodnota As String = prefix.Substring(hledani.Length)
-                Main.DataGridView1.Rows.Item(radek).Cells(3).Value = hodnota
-                writeIni(aktualni_database_cesta & "/Database.od3", Main.DataGridView1.Rows.Item(radek).Cells(0).Value, "Instrument", hodnota)
-            End If
+            Try
+                ' If the instrument is shorter than the prefix or the cell is empty, this throws
+                ' and the row is skipped.
+                If prefix.Substring(0, hledani.Length) = hledani Then
+                    Dim hodnota As String = prefix.Substring(hledani.Length)
+                    Main.DataGridView1.Rows.Item(radek).Cells(3).Value = hodnota
+                    writeIni(aktualni_database_cesta & "/Database.od3", Main.DataGridView1.Rows.Item(radek).Cells(0).Value, "Instrument", hodnota)
+                End If
+            Catch : End Try
         Next
     End Sub
 

@@ -64,12 +64,13 @@ Public Class PrikazyTests
         Dim cesta As String = Vytvorit()
         Otevrit(cesta)
         Dim radky = Hlavni.DataGridView1.Rows
-        radky.RemoveAt(2)
         radky(0).Cells(3).Value = "FX.EURUSD.m"
+        radky(3).Cells(3).Value = "FX.gbpusd"
         Prikaz("/prefix FX.")
         Prikaz("/suffix .m")
 
-        Assert.Equal({"EURUSD", "USDJPY", "gbpusd"}, {radky(0).Cells(3).Value, radky(1).Cells(3).Value, radky(2).Cells(3).Value})
+        ' The deposit's empty instrument is passed over, not the rows after it.
+        Assert.Equal({"EURUSD", "USDJPY", "", "gbpusd"}, {radky(0).Cells(3).Value, radky(1).Cells(3).Value, radky(2).Cells(3).Value, radky(3).Cells(3).Value})
         Assert.Equal("EURUSD", ReadIni(cesta & "/Database.od3", "1", "Instrument", ""))
     End Sub
 
