@@ -121,7 +121,10 @@ Public Class OknaTests
 
     <Fact>
     Public Sub StatistikaZiskuPodleRozmeziADneVTydnu()
-        Otevrit(Vytvorit())
+        ' Record 4, in the trash, falls on a Friday in the range.
+        Dim cesta As String = Vytvorit()
+        writeIni(cesta & "/Database.od3", "4", "Casotevreni", "22.03.2024 10:00:00")
+        Otevrit(cesta)
         Using okno As New Statistika_zisku_v_casovem_rozmezi
             Spustit(okno, "Zisk_za_cas_form_Load")
             okno.ComboBox_vypocet.SelectedIndex = 1
