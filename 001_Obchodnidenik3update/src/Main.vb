@@ -12,7 +12,7 @@ Public Class Main
 
         Try
             My.Computer.Network.DownloadFile("http://updates.example/download/update.ini", Application.StartupPath & "\Update.od3", "", "", False, 5000, True)
-            If ReadIni(Application.StartupPath() & "\Update.od3", "Info", "Nova_verze", "3000").Replace(".", "") > FileVersionInfo.GetVersionInfo(Application.StartupPath & "\Obchodní deník 3.exe").FileVersion.Replace(".", "") Then
+            If New Version(ReadIni(Application.StartupPath() & "\Update.od3", "Info", "Nova_verze", "3.0.0.0")) > New Version(FileVersionInfo.GetVersionInfo(Application.StartupPath & "\Obchodní deník 3.exe").FileVersion) Then
                 Label_info.Text = "Nová verze je k dispozici"
                 Label_nova.Text = "Nová verze: " & ReadIni(Application.StartupPath() & "\Update.od3", "Info", "Nova_verze", "3.0.0.0")
                 Button1.Enabled = True
@@ -32,7 +32,7 @@ Public Class Main
 
         Dim download As String = ReadIni(Application.StartupPath() & "\Update.od3", "Data", "Soubor", "update.zip")
         Label_info.Text = "Stahuji"
-        WC.DownloadFileAsync(New Uri("http://updates.example/download/" & download), "update.zip") 'Download le programme
+        WC.DownloadFileAsync(New Uri("http://updates.example/download/" & download), Application.StartupPath & "\update.zip") 'Download le programme
         Dim processes() As Process  'Fermeture du programme à mettre à jour
         processes = Process.GetProcessesByName("Obchodní deník 3")
         For i As Integer = 0 To processes.Count - 1
@@ -53,8 +53,15 @@ Public Class Main
 
     Private Sub WC_DownloadProgressChanged(sender As Object, e As DownloadProgressChangedEventArgs) Handles WC.DownloadProgressChanged
         ProgressBar1.Value = e.ProgressPercentage
-        If ProgressBar1.Value >= 100 Then
+    End Sub
+
+    Private Sub WC_DownloadFileCompleted(sender As Object, e As AsyncCompletedEventArgs) Handles WC.DownloadFileCompleted
+        ' Installing is offered once the whole file is written; a failed download can be started again.
+        If e.Error Is Nothing Then
             Button3.Enabled = True
+        Else
+            Label_info.Text = "Stažení selhalo"
+            Button1.Enabled = True
         End If
     End Sub
 
@@ -69,8 +76,14 @@ Public Class Main
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         ProgressBar1.Style = ProgressBarStyle.Blocks
+        ' A failed extraction keeps the archive and lets the user install again.
+        If e.Error IsNot Nothing Then
+            Label_info.Text = "Instalace selhala"
+            Button3.Enabled = True
+            Exit Sub
+        End If
         Label_info.Text = "Hotovo"
-        My.Computer.FileSystem.DeleteFile("update.zip")
+        My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\update.zip")
         MsgBox("Program byl úspěšně aktualizován. Nyní ho můžete opět spustit.")
         End
     End Sub
