@@ -38,7 +38,7 @@ Public Class Checklist
     Private Sub save()
         If System.IO.File.Exists(aktualni_database_cesta & "/Checklist/" & vyber_checklistu & ".od3") = False Then
             Try
-                File.Create(aktualni_database_cesta & "/Checklist/" & vyber_checklistu & ".od3")
+                File.Create(aktualni_database_cesta & "/Checklist/" & vyber_checklistu & ".od3").Close()
             Catch
                 MsgBox("Nelze zapisovat na disk. Zkontrolujte, jestli je tento program umístěn na přepisovatelném disku.", MsgBoxStyle.Critical, "Chyba zápisu")
                 End
@@ -61,7 +61,7 @@ Public Class Checklist
         End If
         If System.IO.File.Exists(aktualni_database_cesta & "/Checklist/Strategie.od3") = False Then
             Try
-                File.Create(aktualni_database_cesta & "/Checklist/Strategie.od3")
+                File.Create(aktualni_database_cesta & "/Checklist/Strategie.od3").Close()
             Catch
                 MsgBox("Nelze zapisovat na disk. Zkontrolujte, jestli je tento program umístěn na přepisovatelném disku.", MsgBoxStyle.Critical, "Chyba zápisu")
                 End
@@ -210,6 +210,7 @@ Public Class Checklist
         Catch
         End Try
         save()
+        kontrola_click()
     End Sub
 
     Private Sub ToolStripButton_dolu_Click(sender As Object, e As EventArgs) Handles ToolStripButton_dolu.Click
@@ -227,6 +228,7 @@ Public Class Checklist
         Catch
         End Try
         save()
+        kontrola_click()
     End Sub
 
     Private Sub Checklist_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
@@ -328,7 +330,13 @@ Public Class Checklist
     Private Sub ToolStripButton_prejmenovat_s_Click(sender As Object, e As EventArgs) Handles ToolStripButton_prejmenovat_s.Click
         Me.TopMost = False
         Dim zmenene As Object = InputBox("Změnit název:", "Editovat", ListBox1.SelectedItem)
-        If Not zmenene = Nothing Then
+        If Not zmenene = Nothing And ListBox1.SelectedIndex >= 0 Then
+            ' The same characters as on adding a strategy are replaced, so the name stays a file name.
+            zmenene = zmenene.Replace("\", "_").Replace("/", "_").Replace(":", "_").Replace("*", "_").Replace("?", "_").Replace("""", "_").Replace("<", "_").Replace(">", "_").Replace("|", "_")
+            If StrComp(zmenene, ListBox1.SelectedItem, CompareMethod.Text) <> 0 And System.IO.File.Exists(aktualni_database_cesta & "/Checklist/" & zmenene & ".od3") Then
+                MsgBox("Strategie s tímto názvem již existuje.", MsgBoxStyle.Exclamation, "Editovat")
+                zmenene = ListBox1.SelectedItem
+            End If
             Try
                 ' RenameFile takes only the new file name, not a path. Both files follow the new
                 ' name. A missing _set file, which exists only once a threshold is chosen, makes
