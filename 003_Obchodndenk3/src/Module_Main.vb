@@ -395,7 +395,7 @@ Module Module_Main
 
     ''' <summary>
     ''' Recomputes every statistic from the rows that are currently visible and writes the labels,
-    ''' charts and instrument panel. Also stores the resulting balance in Settings/Zustatek. Columns
+    ''' charts and instrument panel. With no row hidden, stores the balance in Settings/Zustatek. Columns
     ''' used: 3 instrument, 4 TF, 5 order type, 7 order price, 10 RRR, 12 open price, 15 lot, 16
     ''' cancel time, 18 commission, 19 swap, 21 result, 33 MFE, 34 MAE, 36 RRRz.
     ''' </summary>
@@ -809,9 +809,9 @@ Module Module_Main
 
         Dim mena_hodnota As String = funkce_obj.Mena_value(Nothing)
 
-        ' Written on every recomputation, including after a search or filter when only visible
-        ' rows were summed.
-        writeIni(aktualni_database_cesta & "\Database.od3", "Settings", "Zustatek", stav_uctu)
+        ' Written only when no row is hidden, so a search or filter does not store the sum of
+        ' the rows it shows.
+        If Main.DataGridView1.Rows.GetRowCount(DataGridViewElementStates.Visible) = Main.DataGridView1.Rows.Count Then writeIni(aktualni_database_cesta & "\Database.od3", "Settings", "Zustatek", stav_uctu)
 
         'naplneni main tab control 1 hlavni
         Main.Label_zisk.Text = "Celkový zisk + swap + komise: " & zisk & " " & mena_hodnota
@@ -1373,7 +1373,7 @@ Module Module_Main
         Next
 
         Try
-            Kos.DataGridView1.FirstDisplayedScrollingRowIndex = Main.DataGridView1.RowCount - 1
+            Kos.DataGridView1.FirstDisplayedScrollingRowIndex = Kos.DataGridView1.RowCount - 1
         Catch
         End Try
 

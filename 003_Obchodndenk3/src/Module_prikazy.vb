@@ -95,14 +95,17 @@ Module Module_prikazy
             End If
             ' The balance advances on every row, including rows whose return was not recomputed.
             stavuctu = stavuctu + Val(Replace(Main.DataGridView1.Rows.Item(radek).Cells(21).Value, ",", "."))
-            ' Unlike calcpips, this step always runs and stores the absolute price difference
-            ' without Vypocet_pipu. An empty cell reads as 0.
-            Try
-                Dim pips As Decimal = 0
-                pips = CDec(Val(Replace(Main.DataGridView1.Rows.Item(radek).Cells(12).Value, ",", "."))) - CDec(Val(Replace(Main.DataGridView1.Rows.Item(radek).Cells(14).Value, ",", ".")))
-                Main.DataGridView1.Rows.Item(radek).Cells(17).Value = Replace(pips, "-", "")
-                writeIni(aktualni_database_cesta & "/Database.od3", Main.DataGridView1.Rows.Item(radek).Cells(0).Value, "Pips", Replace(pips, "-", ""))
-            Catch : End Try
+            ' As in calcpips, the pips are computed with Vypocet_pipu where the cell is empty or 0,
+            ' or always with vynutit. An empty price cell reads as 0.
+            If Val(Replace(Main.DataGridView1.Rows.Item(radek).Cells(17).Value, ",", ".")) = 0 Or vynutit Then
+                Try
+                    Dim pips As Decimal = 0
+                    pips = CDec(Val(Replace(Main.DataGridView1.Rows.Item(radek).Cells(12).Value, ",", "."))) - CDec(Val(Replace(Main.DataGridView1.Rows.Item(radek).Cells(14).Value, ",", ".")))
+                    pips = funkceObjekt.Vypocet_pipu(pips, Main.DataGridView1.Rows.Item(radek).Cells(3).Value)
+                    Main.DataGridView1.Rows.Item(radek).Cells(17).Value = Replace(pips, "-", "")
+                    writeIni(aktualni_database_cesta & "/Database.od3", Main.DataGridView1.Rows.Item(radek).Cells(0).Value, "Pips", Replace(pips, "-", ""))
+                Catch : End Try
+            End If
         Next
     End Sub
     Public Sub calcrrr()

@@ -13,21 +13,23 @@ Public Class Naklady
         Dim swap As Double = 0
         Dim c As Double = 0
         ' The last grid row is left out of both the sums and the divisor for the averages. With
-        ' exactly one row, pocet is 0 and the averages divide by zero, showing NaN.
+        ' exactly one row, pocet is 0 and the averages show 0.
         Dim pocet As Double = Main.DataGridView1.Rows.Count - 1
         Do Until x = pocet
+            ' An empty (Nothing) cell reads as 0; a value that is no number adds 0, not the previous row's.
+            y = 0 : a = 0 : c = 0
             Try
-                If Main.DataGridView1.Rows(x).Cells(21).Value.ToString <> "" Then
+                If Main.DataGridView1.Rows(x).Cells(21).Value & "" <> "" Then
                     y = Main.DataGridView1.Rows(x).Cells(21).Value
                 Else
                     y = 0
                 End If
-                If Main.DataGridView1.Rows(x).Cells(18).Value.ToString <> "" Then
+                If Main.DataGridView1.Rows(x).Cells(18).Value & "" <> "" Then
                     a = Main.DataGridView1.Rows(x).Cells(18).Value.ToString
                 Else
                     a = 0
                 End If
-                If Main.DataGridView1.Rows(x).Cells(19).Value.ToString <> "" Then
+                If Main.DataGridView1.Rows(x).Cells(19).Value & "" <> "" Then
                     c = Main.DataGridView1.Rows(x).Cells(19).Value.ToString
                 Else
                     c = 0
@@ -46,9 +48,9 @@ Public Class Naklady
         Label_swap.Text = "Celkový swap: " & swap & " " & mena
         Label_swapkomise.Text = "Celkový swap + komise: " & komise + swap & " " & mena
         ' Only the averages are rounded to two decimals. Totals print at full Double precision.
-        Label_komise_p.Text = "Průměrná komise: " & Math.Round(komise / pocet, 2) & " " & mena
-        Label_swap_p.Text = "Průměrný swap: " & Math.Round(swap / pocet, 2) & " " & mena
-        Label_swapkomise_p.Text = "Průměrný swap + komise: " & Math.Round((komise + swap) / pocet, 2) & " " & mena
+        Label_komise_p.Text = "Průměrná komise: " & Math.Round(komise / Math.Max(pocet, 1), 2) & " " & mena
+        Label_swap_p.Text = "Průměrný swap: " & Math.Round(swap / Math.Max(pocet, 1), 2) & " " & mena
+        Label_swapkomise_p.Text = "Průměrný swap + komise: " & Math.Round((komise + swap) / Math.Max(pocet, 1), 2) & " " & mena
         ' Column 21 already includes swap and commission, so both are subtracted back out: 100 - 5
         ' - 2 = 93.
         Label_zisk_v_hrubim.Text = "Celkový zisk (bez nákladů): " & total_zisk - komise - swap & " " & mena

@@ -3,8 +3,8 @@ Public Class Statistika_zisku_v_casovem_rozmezi
 
     Private Sub Button1_zaloha()
 
-        DateTimePicker1.Value = Format(DateTimePicker1.Value, "dd/MM/yyyy 00:00:00")
-        DateTimePicker2.Value = Format(DateTimePicker2.Value, "dd/MM/yyyy 23:59:59")
+        DateTimePicker1.Value = DateTimePicker1.Value.Date
+        DateTimePicker2.Value = DateTimePicker2.Value.Date.AddDays(1).AddSeconds(-1)
 
         Dim rada As Double = 0
         Dim ft As Double = 0
@@ -60,8 +60,8 @@ Public Class Statistika_zisku_v_casovem_rozmezi
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        DateTimePicker1.Value = Format(DateTimePicker1.Value, "dd/MM/yyyy 00:00:00")
-        DateTimePicker2.Value = Format(DateTimePicker2.Value, "dd/MM/yyyy 23:59:59")
+        DateTimePicker1.Value = DateTimePicker1.Value.Date
+        DateTimePicker2.Value = DateTimePicker2.Value.Date.AddDays(1).AddSeconds(-1)
 
         Dim rada As Double = 0
         Dim ft As Double = 0
@@ -194,8 +194,8 @@ Public Class Statistika_zisku_v_casovem_rozmezi
             DateTimePicker2.Value = Now
         End If
 
-        DateTimePicker1.Value = Format(DateTimePicker1.Value, "dd/MM/yyyy 00:00:00")
-        DateTimePicker2.Value = Format(DateTimePicker2.Value, "dd/MM/yyyy 23:59:59")
+        DateTimePicker1.Value = DateTimePicker1.Value.Date
+        DateTimePicker2.Value = DateTimePicker2.Value.Date.AddDays(1).AddSeconds(-1)
 
         'Pamet poslednich nastaveni
         writeIni(aktualni_database_cesta & "/Database.od3", "Statistika_zisku_v_casovem_rozmezi", "Historie", ComboBox_historie.SelectedIndex)
@@ -208,8 +208,8 @@ Public Class Statistika_zisku_v_casovem_rozmezi
 
     Private Sub Button_dny_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_dny.Click
 
-        DateTimePicker1.Value = Format(DateTimePicker1.Value, "dd/MM/yyyy 00:00:00")
-        DateTimePicker2.Value = Format(DateTimePicker2.Value, "dd/MM/yyyy 23:59:59")
+        DateTimePicker1.Value = DateTimePicker1.Value.Date
+        DateTimePicker2.Value = DateTimePicker2.Value.Date.AddDays(1).AddSeconds(-1)
 
         Dim rada As Double = 0
         Dim ft As Double = 0
@@ -242,7 +242,8 @@ Public Class Statistika_zisku_v_casovem_rozmezi
 
             dayOfWeek = DateTime.Parse(obchodni_cas).DayOfWeek
 
-            If dayOfWeek = ComboBox_dny.SelectedIndex Then
+            ' A record without that time (the placeholder year 1000) has no weekday.
+            If dayOfWeek = ComboBox_dny.SelectedIndex And obchodni_cas.Year <> 1000 Then
 
                 If Not ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vyslednyzisk", "") = "" And ReadIni(aktualni_database_cesta & "/Database.od3", i, "Delete", "0") = 0 Then 'Overeni zda doslo k predcasnemu uzavreni obchodu
 

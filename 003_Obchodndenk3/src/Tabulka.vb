@@ -29,7 +29,8 @@ Public Class Tabulka
 
                 Next
 
-                strResult.Append("\intbl \cell \row")
+                ' One \cell closes each of the row's cells.
+                strResult.Append("\intbl " & String.Concat(Enumerable.Repeat("\cell ", NumericUpDown_sloupce.Value)) & "\row")
 
             Next
 
@@ -63,7 +64,7 @@ Public Class Tabulka
 
                 ' Resets the running edge so each row starts again from the left margin.
                 sirka_radku = 0
-                strResult.Append("\intbl \cell \row")
+                strResult.Append("\intbl " & String.Concat(Enumerable.Repeat("\cell ", DataGridView1.Columns.Count)) & "\row")
 
             Next
 

@@ -83,9 +83,64 @@ Public Class OknaTests
     <Fact>
     Public Sub ChecklistPosunNahoruNeztratiPolozku()
         Using okno As Checklist = Checklist_se_strategii()
+            okno.CheckedListBox1.SetItemChecked(2, True)
+            Spustit(okno, "kontrola_click")
             okno.CheckedListBox1.SelectedIndex = 2
             Spustit(okno, "ToolStripButton_nahoru_Click")
             Assert.Equal({"Trend", "Bez zprav", "RRR nad 2"}, File.ReadAllLines(aktualni_database_cesta & "/Checklist/Breakout.od3"))
+            ' The moved copy is not ticked, and the count says so.
+            Assert.Equal("Zaškrtnuto: 0/3", okno.StatusLabel_zaskrtnuto.Text)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Runs a routine and answers the dialogs (InputBox, MsgBox) it opens: a text box gets the next
+    ''' text, then the dialog is confirmed. Returns how many dialogs were answered.
+    ''' </summary>
+    Private Shared Function Odpovedet(rutina As Action, ParamArray texty As String()) As Integer
+        Dim fronta As New Queue(Of String)(texty)
+        Dim pocet As Integer = 0
+        Dim casovac As New Timer With {.Interval = 100}
+        AddHandler casovac.Tick, Sub()
+                                     For Each dialog As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList
+                                         pocet += 1
+                                         Dim pole As TextBox = dialog.Controls.OfType(Of TextBox).FirstOrDefault
+                                         If pole IsNot Nothing Then pole.Text = fronta.Dequeue()
+                                         If dialog.AcceptButton IsNot Nothing Then dialog.AcceptButton.PerformClick() Else dialog.DialogResult = DialogResult.OK
+                                     Next
+                                 End Sub
+        casovac.Start()
+        Try
+            rutina()
+        Finally
+            casovac.Dispose()
+        End Try
+        Return pocet
+    End Function
+
+    <Fact>
+    Public Sub ChecklistUlozeniAPrejmenovaniStrategie()
+        Using okno As Checklist = Checklist_se_strategii()
+            ' A strategy without its list file yet: saving creates it.
+            okno.ListBox1.Items.Add("Scalp")
+            okno.ListBox1.SelectedIndex = 1
+            Spustit(okno, "listbox1click")
+            okno.CheckedListBox1.Items.Add("Objem")
+            Spustit(okno, "save")
+            Assert.Equal({"Objem"}, File.ReadAllLines(aktualni_database_cesta & "/Checklist/Scalp.od3"))
+
+            ' With nothing selected, renaming changes nothing.
+            okno.ListBox1.SelectedIndex = -1
+            Odpovedet(Sub() Spustit(okno, "ToolStripButton_prejmenovat_s_Click"), "Novy")
+            ' A separator becomes "_", as on adding, and the files follow the name.
+            okno.ListBox1.SelectedIndex = 0
+            Odpovedet(Sub() Spustit(okno, "ToolStripButton_prejmenovat_s_Click"), "Breakout/H1")
+            Assert.Equal({"Breakout_H1", "Scalp"}, okno.ListBox1.Items.Cast(Of String).ToArray)
+            Assert.Equal(3, File.ReadAllLines(aktualni_database_cesta & "/Checklist/Breakout_H1.od3").Length)
+            ' Another strategy's name is refused with a message.
+            Assert.Equal(2, Odpovedet(Sub() Spustit(okno, "ToolStripButton_prejmenovat_s_Click"), "Scalp"))
+            Assert.Equal({"Breakout_H1", "Scalp"}, okno.ListBox1.Items.Cast(Of String).ToArray)
+            Assert.Equal({"Objem"}, File.ReadAllLines(aktualni_database_cesta & "/Checklist/Scalp.od3"))
         End Using
     End Sub
 
@@ -110,6 +165,8 @@ Public Class OknaTests
     Public Sub NakladySectouRadkyDeniku()
         Otevrit(Vytvorit())
         Using okno As New Naklady
+            ' A row added in the grid leaves its commission cell empty (Nothing): it adds 0.
+            Hlavni.DataGridView1.Rows(2).Cells(18).Value = Nothing
             Spustit(okno, "Naklady_Load")
             Assert.Equal("Celková komise: -10 CZK", okno.Label_komise.Text)
             Assert.Equal("Celkový swap: -2 CZK", okno.Label_swap.Text)

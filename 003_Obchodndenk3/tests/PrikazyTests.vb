@@ -57,6 +57,12 @@ Public Class PrikazyTests
         Assert.Equal(60D, CDec(radky(0).Cells(17).Value))
         Assert.Equal(50D, CDec(radky(1).Cells(17).Value))
         Assert.Equal(9.5D, CDec(radky(2).Cells(17).Value))
+
+        ' /calcall fills an empty pip cell the same way and keeps a filled one.
+        radky(0).Cells(17).Value = ""
+        Prikaz("/calcall")
+        Assert.Equal(60D, CDec(radky(0).Cells(17).Value))
+        Assert.Equal(50D, CDec(radky(1).Cells(17).Value))
     End Sub
 
     <Fact>
