@@ -1,13 +1,12 @@
 Partial Public Class Kalkulator
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     Dim funkce As Funkce = New Funkce
     ''' <summary>
-    ''' Rates are fractions, not percent: 0.003 is 0.3 %, so 10000 costs 30.
+    ''' BunnyGirl distances in price, named by their pips on a pair quoted to four decimals:
+    ''' 0.003 is 30 pips.
     ''' </summary>
-    Dim dvacetpet2 As Double = 0.003
+    Dim tricet As Double = 0.003
     Dim dvacetpet As Double = 0.0025
     Dim pet As Double = 0.0005
     Dim dvacet As Double = 0.002

@@ -226,7 +226,7 @@ Partial Public Class Kalkulator
         Dim pole() As TextBox = If(druha_zalozka, {TextBox_BG1_2, TextBox_BG2_2, TextBox_BG3_2, TextBox_BG4_2, TextBox_BG5_2}, {TextBox_BG1, TextBox_BG2, TextBox_BG3, TextBox_BG4, TextBox_BG5})
         Dim pokyn As Double = prekrizeni + smer * (pet + spread)
         'Pokyn, SL, TP1..3 jako posun od pokynu
-        Dim posuny() As Double = {0, -If(druha_zalozka, dvacetpet2, dvacetpet), dvacet, ctyricet, sedesat}
+        Dim posuny() As Double = {0, -If(druha_zalozka, tricet, dvacetpet), dvacet, ctyricet, sedesat}
         For i As Integer = 0 To 4
             pole(i).Text = Math.Round(pokyn + smer * posuny(i), 5)
         Next
