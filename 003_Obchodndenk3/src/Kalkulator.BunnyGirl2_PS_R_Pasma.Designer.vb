@@ -28,13 +28,13 @@ Partial Class Kalkulator
     Friend WithEvents Label52 As Label
     Friend WithEvents Label53 As Label
     Friend WithEvents Label54 As Label
-    Friend WithEvents TextBox_ps_instrument As ComboBox
+    Friend WithEvents ComboBox_ps_instrument As ComboBox
     Friend WithEvents Label56 As Label
-    Friend WithEvents TextBox_ps_kurz As NumericUpDown
-    Friend WithEvents TextBox_ps_vstup As NumericUpDown
-    Friend WithEvents TextBox_ps_risk As NumericUpDown
-    Friend WithEvents TextBox_ps_sl As NumericUpDown
-    Friend WithEvents TextBox_ps_pocet_kontraktu As NumericUpDown
+    Friend WithEvents NumericUpDown_ps_kurz As NumericUpDown
+    Friend WithEvents NumericUpDown_ps_vstup As NumericUpDown
+    Friend WithEvents NumericUpDown_ps_risk As NumericUpDown
+    Friend WithEvents NumericUpDown_ps_sl As NumericUpDown
+    Friend WithEvents NumericUpDown_ps_pocet_kontraktu As NumericUpDown
     Friend WithEvents DataGridView1 As DataGridView
     Friend WithEvents CheckBox_vzdy_navrchu As CheckBox
     Friend WithEvents Instrument As DataGridViewTextBoxColumn

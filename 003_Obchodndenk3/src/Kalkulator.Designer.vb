@@ -14,11 +14,11 @@ Partial Class Kalkulator
         Me.GroupBox_vypocet_risku_velikostuctu_sec = New System.Windows.Forms.GroupBox()
         Me.TextBox_vypocet_risku_riskcastka_sec = New System.Windows.Forms.TextBox()
         Me.Button_vypocet_risku_copy_sec = New System.Windows.Forms.Button()
-        Me.TextBox_vypocet_risku_velikostuctu_sec = New System.Windows.Forms.NumericUpDown()
+        Me.NumericUpDown_vypocet_risku_velikostuctu_sec = New System.Windows.Forms.NumericUpDown()
         Me.Label_vypocet_risku_mena4 = New System.Windows.Forms.Label()
         Me.Label29 = New System.Windows.Forms.Label()
         Me.Label_vypocet_risku_mena3 = New System.Windows.Forms.Label()
-        Me.TextBox_vypocet_risku_velikostuctu = New System.Windows.Forms.NumericUpDown()
+        Me.NumericUpDown_vypocet_risku_velikostuctu = New System.Windows.Forms.NumericUpDown()
         Me.LinkLabel3 = New System.Windows.Forms.LinkLabel()
         Me.Button_vypocet_risku_copy = New System.Windows.Forms.Button()
         Me.Label_vypocet_risku_mena2 = New System.Windows.Forms.Label()
@@ -70,9 +70,9 @@ Partial Class Kalkulator
         Me.NumericUpDown_prevod_R_jednoR = New System.Windows.Forms.NumericUpDown()
         Me.Label57 = New System.Windows.Forms.Label()
         Me.TabPage_kelly = New System.Windows.Forms.TabPage()
-        Me.TextBox_kelly_prumerneRRR = New System.Windows.Forms.NumericUpDown()
+        Me.NumericUpDown_kelly_prumerneRRR = New System.Windows.Forms.NumericUpDown()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.TextBox1_kelly_uspesnost = New System.Windows.Forms.NumericUpDown()
+        Me.NumericUpDown_kelly_uspesnost = New System.Windows.Forms.NumericUpDown()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -183,11 +183,11 @@ Partial Class Kalkulator
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.Instrument = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.kurz = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.TextBox_ps_kurz = New System.Windows.Forms.NumericUpDown()
-        Me.TextBox_ps_vstup = New System.Windows.Forms.NumericUpDown()
-        Me.TextBox_ps_risk = New System.Windows.Forms.NumericUpDown()
-        Me.TextBox_ps_sl = New System.Windows.Forms.NumericUpDown()
-        Me.TextBox_ps_pocet_kontraktu = New System.Windows.Forms.NumericUpDown()
+        Me.NumericUpDown_ps_kurz = New System.Windows.Forms.NumericUpDown()
+        Me.NumericUpDown_ps_vstup = New System.Windows.Forms.NumericUpDown()
+        Me.NumericUpDown_ps_risk = New System.Windows.Forms.NumericUpDown()
+        Me.NumericUpDown_ps_sl = New System.Windows.Forms.NumericUpDown()
+        Me.NumericUpDown_ps_pocet_kontraktu = New System.Windows.Forms.NumericUpDown()
         Me.Label56 = New System.Windows.Forms.Label()
         Me.Label_kurz = New System.Windows.Forms.Label()
         Me.Label50 = New System.Windows.Forms.Label()
@@ -197,7 +197,7 @@ Partial Class Kalkulator
         Me.Label52 = New System.Windows.Forms.Label()
         Me.Label53 = New System.Windows.Forms.Label()
         Me.Label54 = New System.Windows.Forms.Label()
-        Me.TextBox_ps_instrument = New System.Windows.Forms.ComboBox()
+        Me.ComboBox_ps_instrument = New System.Windows.Forms.ComboBox()
         Me.TabPage_casovapasma = New System.Windows.Forms.TabPage()
         Me.Label_casovapasma_sydney = New System.Windows.Forms.Label()
         Me.Label_casovapasma_newyork = New System.Windows.Forms.Label()
@@ -215,8 +215,8 @@ Partial Class Kalkulator
         Me.TabControl1.SuspendLayout()
         Me.TabPage_vypocet_risku.SuspendLayout()
         Me.GroupBox_vypocet_risku_velikostuctu_sec.SuspendLayout()
-        CType(Me.TextBox_vypocet_risku_velikostuctu_sec, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextBox_vypocet_risku_velikostuctu, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDown_vypocet_risku_velikostuctu_sec, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDown_vypocet_risku_velikostuctu, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage_rrr.SuspendLayout()
         Me.TabPage_R.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
@@ -225,9 +225,9 @@ Partial Class Kalkulator
         CType(Me.NumericUpDown_prevod_R_pocetR, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NumericUpDown_prevod_R_jednoR, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage_kelly.SuspendLayout()
-        CType(Me.TextBox_kelly_prumerneRRR, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDown_kelly_prumerneRRR, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox1.SuspendLayout()
-        CType(Me.TextBox1_kelly_uspesnost, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDown_kelly_uspesnost, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NumericUpDown_kelly_pocet_ziskovych_obchodu, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NumericUpDown_kelly_pocet_ztratovych_obchodu, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage_pivoty.SuspendLayout()
@@ -242,11 +242,11 @@ Partial Class Kalkulator
         CType(Me.NumericUpDown_BG_Prekrizeni_2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage_ps.SuspendLayout()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextBox_ps_kurz, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextBox_ps_vstup, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextBox_ps_risk, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextBox_ps_sl, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextBox_ps_pocet_kontraktu, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDown_ps_kurz, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDown_ps_vstup, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDown_ps_risk, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDown_ps_sl, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDown_ps_pocet_kontraktu, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage_casovapasma.SuspendLayout()
         Me.SuspendLayout()
         'TabControl1
@@ -271,7 +271,7 @@ Partial Class Kalkulator
         'TabPage_vypocet_risku
         Me.TabPage_vypocet_risku.Controls.Add(Me.CheckBox_vypocet_risku_velikostuctu_sec)
         Me.TabPage_vypocet_risku.Controls.Add(Me.GroupBox_vypocet_risku_velikostuctu_sec)
-        Me.TabPage_vypocet_risku.Controls.Add(Me.TextBox_vypocet_risku_velikostuctu)
+        Me.TabPage_vypocet_risku.Controls.Add(Me.NumericUpDown_vypocet_risku_velikostuctu)
         Me.TabPage_vypocet_risku.Controls.Add(Me.LinkLabel3)
         Me.TabPage_vypocet_risku.Controls.Add(Me.Button_vypocet_risku_copy)
         Me.TabPage_vypocet_risku.Controls.Add(Me.Label_vypocet_risku_mena2)
@@ -301,7 +301,7 @@ Partial Class Kalkulator
         'GroupBox_vypocet_risku_velikostuctu_sec
         Me.GroupBox_vypocet_risku_velikostuctu_sec.Controls.Add(Me.TextBox_vypocet_risku_riskcastka_sec)
         Me.GroupBox_vypocet_risku_velikostuctu_sec.Controls.Add(Me.Button_vypocet_risku_copy_sec)
-        Me.GroupBox_vypocet_risku_velikostuctu_sec.Controls.Add(Me.TextBox_vypocet_risku_velikostuctu_sec)
+        Me.GroupBox_vypocet_risku_velikostuctu_sec.Controls.Add(Me.NumericUpDown_vypocet_risku_velikostuctu_sec)
         Me.GroupBox_vypocet_risku_velikostuctu_sec.Controls.Add(Me.Label_vypocet_risku_mena4)
         Me.GroupBox_vypocet_risku_velikostuctu_sec.Controls.Add(Me.Label29)
         Me.GroupBox_vypocet_risku_velikostuctu_sec.Controls.Add(Me.Label_vypocet_risku_mena3)
@@ -328,15 +328,15 @@ Partial Class Kalkulator
         Me.Button_vypocet_risku_copy_sec.Text = "C"
         Me.ToolTip1.SetToolTip(Me.Button_vypocet_risku_copy_sec, "Kopírovat do schránky")
         Me.Button_vypocet_risku_copy_sec.UseVisualStyleBackColor = True
-        'TextBox_vypocet_risku_velikostuctu_sec
-        Me.TextBox_vypocet_risku_velikostuctu_sec.DecimalPlaces = 2
-        Me.TextBox_vypocet_risku_velikostuctu_sec.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.TextBox_vypocet_risku_velikostuctu_sec.Increment = New Decimal(New Integer() {1000, 0, 0, 0})
-        Me.TextBox_vypocet_risku_velikostuctu_sec.Location = New System.Drawing.Point(9, 28)
-        Me.TextBox_vypocet_risku_velikostuctu_sec.Maximum = New Decimal(New Integer() {-1530494977, 232830, 0, 0})
-        Me.TextBox_vypocet_risku_velikostuctu_sec.Name = "TextBox_vypocet_risku_velikostuctu_sec"
-        Me.TextBox_vypocet_risku_velikostuctu_sec.Size = New System.Drawing.Size(100, 22)
-        Me.TextBox_vypocet_risku_velikostuctu_sec.TabIndex = 39
+        'NumericUpDown_vypocet_risku_velikostuctu_sec
+        Me.NumericUpDown_vypocet_risku_velikostuctu_sec.DecimalPlaces = 2
+        Me.NumericUpDown_vypocet_risku_velikostuctu_sec.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.NumericUpDown_vypocet_risku_velikostuctu_sec.Increment = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NumericUpDown_vypocet_risku_velikostuctu_sec.Location = New System.Drawing.Point(9, 28)
+        Me.NumericUpDown_vypocet_risku_velikostuctu_sec.Maximum = New Decimal(New Integer() {-1530494977, 232830, 0, 0})
+        Me.NumericUpDown_vypocet_risku_velikostuctu_sec.Name = "NumericUpDown_vypocet_risku_velikostuctu_sec"
+        Me.NumericUpDown_vypocet_risku_velikostuctu_sec.Size = New System.Drawing.Size(100, 22)
+        Me.NumericUpDown_vypocet_risku_velikostuctu_sec.TabIndex = 39
         'Label_vypocet_risku_mena4
         Me.Label_vypocet_risku_mena4.AutoSize = True
         Me.Label_vypocet_risku_mena4.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
@@ -361,15 +361,15 @@ Partial Class Kalkulator
         Me.Label_vypocet_risku_mena3.Size = New System.Drawing.Size(37, 16)
         Me.Label_vypocet_risku_mena3.TabIndex = 42
         Me.Label_vypocet_risku_mena3.Text = "USD"
-        'TextBox_vypocet_risku_velikostuctu
-        Me.TextBox_vypocet_risku_velikostuctu.DecimalPlaces = 2
-        Me.TextBox_vypocet_risku_velikostuctu.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.TextBox_vypocet_risku_velikostuctu.Increment = New Decimal(New Integer() {1000, 0, 0, 0})
-        Me.TextBox_vypocet_risku_velikostuctu.Location = New System.Drawing.Point(146, 65)
-        Me.TextBox_vypocet_risku_velikostuctu.Maximum = New Decimal(New Integer() {-1530494977, 232830, 0, 0})
-        Me.TextBox_vypocet_risku_velikostuctu.Name = "TextBox_vypocet_risku_velikostuctu"
-        Me.TextBox_vypocet_risku_velikostuctu.Size = New System.Drawing.Size(96, 22)
-        Me.TextBox_vypocet_risku_velikostuctu.TabIndex = 38
+        'NumericUpDown_vypocet_risku_velikostuctu
+        Me.NumericUpDown_vypocet_risku_velikostuctu.DecimalPlaces = 2
+        Me.NumericUpDown_vypocet_risku_velikostuctu.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.NumericUpDown_vypocet_risku_velikostuctu.Increment = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NumericUpDown_vypocet_risku_velikostuctu.Location = New System.Drawing.Point(146, 65)
+        Me.NumericUpDown_vypocet_risku_velikostuctu.Maximum = New Decimal(New Integer() {-1530494977, 232830, 0, 0})
+        Me.NumericUpDown_vypocet_risku_velikostuctu.Name = "NumericUpDown_vypocet_risku_velikostuctu"
+        Me.NumericUpDown_vypocet_risku_velikostuctu.Size = New System.Drawing.Size(96, 22)
+        Me.NumericUpDown_vypocet_risku_velikostuctu.TabIndex = 38
         'LinkLabel3
         Me.LinkLabel3.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.LinkLabel3.AutoSize = True
@@ -865,7 +865,7 @@ Partial Class Kalkulator
         Me.Label57.TabIndex = 0
         Me.Label57.Text = "1 R ="
         'TabPage_kelly
-        Me.TabPage_kelly.Controls.Add(Me.TextBox_kelly_prumerneRRR)
+        Me.TabPage_kelly.Controls.Add(Me.NumericUpDown_kelly_prumerneRRR)
         Me.TabPage_kelly.Controls.Add(Me.GroupBox1)
         Me.TabPage_kelly.Controls.Add(Me.Label3)
         Me.TabPage_kelly.Controls.Add(Me.Label12)
@@ -880,21 +880,21 @@ Partial Class Kalkulator
         Me.TabPage_kelly.TabIndex = 1
         Me.TabPage_kelly.Text = "Kelly"
         Me.TabPage_kelly.UseVisualStyleBackColor = True
-        'TextBox_kelly_prumerneRRR
-        Me.TextBox_kelly_prumerneRRR.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        'NumericUpDown_kelly_prumerneRRR
+        Me.NumericUpDown_kelly_prumerneRRR.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.TextBox_kelly_prumerneRRR.DecimalPlaces = 2
-        Me.TextBox_kelly_prumerneRRR.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.TextBox_kelly_prumerneRRR.Location = New System.Drawing.Point(222, 233)
-        Me.TextBox_kelly_prumerneRRR.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
-        Me.TextBox_kelly_prumerneRRR.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})
-        Me.TextBox_kelly_prumerneRRR.Name = "TextBox_kelly_prumerneRRR"
-        Me.TextBox_kelly_prumerneRRR.Size = New System.Drawing.Size(130, 22)
-        Me.TextBox_kelly_prumerneRRR.TabIndex = 18
+        Me.NumericUpDown_kelly_prumerneRRR.DecimalPlaces = 2
+        Me.NumericUpDown_kelly_prumerneRRR.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.NumericUpDown_kelly_prumerneRRR.Location = New System.Drawing.Point(222, 233)
+        Me.NumericUpDown_kelly_prumerneRRR.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
+        Me.NumericUpDown_kelly_prumerneRRR.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})
+        Me.NumericUpDown_kelly_prumerneRRR.Name = "NumericUpDown_kelly_prumerneRRR"
+        Me.NumericUpDown_kelly_prumerneRRR.Size = New System.Drawing.Size(130, 22)
+        Me.NumericUpDown_kelly_prumerneRRR.TabIndex = 18
         'GroupBox1
         Me.GroupBox1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GroupBox1.Controls.Add(Me.TextBox1_kelly_uspesnost)
+        Me.GroupBox1.Controls.Add(Me.NumericUpDown_kelly_uspesnost)
         Me.GroupBox1.Controls.Add(Me.Label4)
         Me.GroupBox1.Controls.Add(Me.Label1)
         Me.GroupBox1.Controls.Add(Me.Label2)
@@ -908,15 +908,15 @@ Partial Class Kalkulator
         Me.GroupBox1.TabIndex = 55
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "Výpočet úspěšnosti:"
-        'TextBox1_kelly_uspesnost
-        Me.TextBox1_kelly_uspesnost.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        'NumericUpDown_kelly_uspesnost
+        Me.NumericUpDown_kelly_uspesnost.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.TextBox1_kelly_uspesnost.DecimalPlaces = 2
-        Me.TextBox1_kelly_uspesnost.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.TextBox1_kelly_uspesnost.Location = New System.Drawing.Point(213, 97)
-        Me.TextBox1_kelly_uspesnost.Name = "TextBox1_kelly_uspesnost"
-        Me.TextBox1_kelly_uspesnost.Size = New System.Drawing.Size(130, 22)
-        Me.TextBox1_kelly_uspesnost.TabIndex = 17
+        Me.NumericUpDown_kelly_uspesnost.DecimalPlaces = 2
+        Me.NumericUpDown_kelly_uspesnost.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.NumericUpDown_kelly_uspesnost.Location = New System.Drawing.Point(213, 97)
+        Me.NumericUpDown_kelly_uspesnost.Name = "NumericUpDown_kelly_uspesnost"
+        Me.NumericUpDown_kelly_uspesnost.Size = New System.Drawing.Size(130, 22)
+        Me.NumericUpDown_kelly_uspesnost.TabIndex = 17
         'Label4
         Me.Label4.AutoSize = True
         Me.Label4.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
@@ -1969,11 +1969,11 @@ Partial Class Kalkulator
         'TabPage_ps
         Me.TabPage_ps.Controls.Add(Me.Label55)
         Me.TabPage_ps.Controls.Add(Me.DataGridView1)
-        Me.TabPage_ps.Controls.Add(Me.TextBox_ps_kurz)
-        Me.TabPage_ps.Controls.Add(Me.TextBox_ps_vstup)
-        Me.TabPage_ps.Controls.Add(Me.TextBox_ps_risk)
-        Me.TabPage_ps.Controls.Add(Me.TextBox_ps_sl)
-        Me.TabPage_ps.Controls.Add(Me.TextBox_ps_pocet_kontraktu)
+        Me.TabPage_ps.Controls.Add(Me.NumericUpDown_ps_kurz)
+        Me.TabPage_ps.Controls.Add(Me.NumericUpDown_ps_vstup)
+        Me.TabPage_ps.Controls.Add(Me.NumericUpDown_ps_risk)
+        Me.TabPage_ps.Controls.Add(Me.NumericUpDown_ps_sl)
+        Me.TabPage_ps.Controls.Add(Me.NumericUpDown_ps_pocet_kontraktu)
         Me.TabPage_ps.Controls.Add(Me.Label56)
         Me.TabPage_ps.Controls.Add(Me.Label_kurz)
         Me.TabPage_ps.Controls.Add(Me.Label50)
@@ -1983,7 +1983,7 @@ Partial Class Kalkulator
         Me.TabPage_ps.Controls.Add(Me.Label52)
         Me.TabPage_ps.Controls.Add(Me.Label53)
         Me.TabPage_ps.Controls.Add(Me.Label54)
-        Me.TabPage_ps.Controls.Add(Me.TextBox_ps_instrument)
+        Me.TabPage_ps.Controls.Add(Me.ComboBox_ps_instrument)
         Me.TabPage_ps.Location = New System.Drawing.Point(4, 22)
         Me.TabPage_ps.Margin = New System.Windows.Forms.Padding(2, 2, 2, 2)
         Me.TabPage_ps.Name = "TabPage_ps"
@@ -2032,71 +2032,71 @@ Partial Class Kalkulator
         Me.kurz.Name = "kurz"
         Me.kurz.ReadOnly = True
         Me.kurz.Visible = False
-        'TextBox_ps_kurz
-        Me.TextBox_ps_kurz.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        'NumericUpDown_ps_kurz
+        Me.NumericUpDown_ps_kurz.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.TextBox_ps_kurz.DecimalPlaces = 5
-        Me.TextBox_ps_kurz.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!)
-        Me.TextBox_ps_kurz.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
-        Me.TextBox_ps_kurz.Location = New System.Drawing.Point(361, 127)
-        Me.TextBox_ps_kurz.Margin = New System.Windows.Forms.Padding(2, 2, 2, 2)
-        Me.TextBox_ps_kurz.Maximum = New Decimal(New Integer() {99900000, 0, 0, 0})
-        Me.TextBox_ps_kurz.Name = "TextBox_ps_kurz"
-        Me.TextBox_ps_kurz.Size = New System.Drawing.Size(115, 24)
-        Me.TextBox_ps_kurz.TabIndex = 65
-        Me.TextBox_ps_kurz.Value = New Decimal(New Integer() {1, 0, 0, 0})
-        'TextBox_ps_vstup
-        Me.TextBox_ps_vstup.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.NumericUpDown_ps_kurz.DecimalPlaces = 5
+        Me.NumericUpDown_ps_kurz.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!)
+        Me.NumericUpDown_ps_kurz.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown_ps_kurz.Location = New System.Drawing.Point(361, 127)
+        Me.NumericUpDown_ps_kurz.Margin = New System.Windows.Forms.Padding(2, 2, 2, 2)
+        Me.NumericUpDown_ps_kurz.Maximum = New Decimal(New Integer() {99900000, 0, 0, 0})
+        Me.NumericUpDown_ps_kurz.Name = "NumericUpDown_ps_kurz"
+        Me.NumericUpDown_ps_kurz.Size = New System.Drawing.Size(115, 24)
+        Me.NumericUpDown_ps_kurz.TabIndex = 65
+        Me.NumericUpDown_ps_kurz.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        'NumericUpDown_ps_vstup
+        Me.NumericUpDown_ps_vstup.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.TextBox_ps_vstup.DecimalPlaces = 5
-        Me.TextBox_ps_vstup.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!)
-        Me.TextBox_ps_vstup.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
-        Me.TextBox_ps_vstup.Location = New System.Drawing.Point(361, 46)
-        Me.TextBox_ps_vstup.Margin = New System.Windows.Forms.Padding(2, 2, 2, 2)
-        Me.TextBox_ps_vstup.Maximum = New Decimal(New Integer() {99900000, 0, 0, 0})
-        Me.TextBox_ps_vstup.Name = "TextBox_ps_vstup"
-        Me.TextBox_ps_vstup.Size = New System.Drawing.Size(115, 24)
-        Me.TextBox_ps_vstup.TabIndex = 62
-        'TextBox_ps_risk
-        Me.TextBox_ps_risk.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.NumericUpDown_ps_vstup.DecimalPlaces = 5
+        Me.NumericUpDown_ps_vstup.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!)
+        Me.NumericUpDown_ps_vstup.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown_ps_vstup.Location = New System.Drawing.Point(361, 46)
+        Me.NumericUpDown_ps_vstup.Margin = New System.Windows.Forms.Padding(2, 2, 2, 2)
+        Me.NumericUpDown_ps_vstup.Maximum = New Decimal(New Integer() {99900000, 0, 0, 0})
+        Me.NumericUpDown_ps_vstup.Name = "NumericUpDown_ps_vstup"
+        Me.NumericUpDown_ps_vstup.Size = New System.Drawing.Size(115, 24)
+        Me.NumericUpDown_ps_vstup.TabIndex = 62
+        'NumericUpDown_ps_risk
+        Me.NumericUpDown_ps_risk.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.TextBox_ps_risk.DecimalPlaces = 2
-        Me.TextBox_ps_risk.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!)
-        Me.TextBox_ps_risk.Increment = New Decimal(New Integer() {10, 0, 0, 0})
-        Me.TextBox_ps_risk.Location = New System.Drawing.Point(361, 19)
-        Me.TextBox_ps_risk.Margin = New System.Windows.Forms.Padding(2, 2, 2, 2)
-        Me.TextBox_ps_risk.Maximum = New Decimal(New Integer() {999999999, 0, 0, 0})
-        Me.TextBox_ps_risk.Name = "TextBox_ps_risk"
-        Me.TextBox_ps_risk.Size = New System.Drawing.Size(115, 24)
-        Me.TextBox_ps_risk.TabIndex = 61
-        'TextBox_ps_sl
-        Me.TextBox_ps_sl.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.NumericUpDown_ps_risk.DecimalPlaces = 2
+        Me.NumericUpDown_ps_risk.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!)
+        Me.NumericUpDown_ps_risk.Increment = New Decimal(New Integer() {10, 0, 0, 0})
+        Me.NumericUpDown_ps_risk.Location = New System.Drawing.Point(361, 19)
+        Me.NumericUpDown_ps_risk.Margin = New System.Windows.Forms.Padding(2, 2, 2, 2)
+        Me.NumericUpDown_ps_risk.Maximum = New Decimal(New Integer() {999999999, 0, 0, 0})
+        Me.NumericUpDown_ps_risk.Name = "NumericUpDown_ps_risk"
+        Me.NumericUpDown_ps_risk.Size = New System.Drawing.Size(115, 24)
+        Me.NumericUpDown_ps_risk.TabIndex = 61
+        'NumericUpDown_ps_sl
+        Me.NumericUpDown_ps_sl.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.TextBox_ps_sl.DecimalPlaces = 5
-        Me.TextBox_ps_sl.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!)
-        Me.TextBox_ps_sl.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
-        Me.TextBox_ps_sl.Location = New System.Drawing.Point(361, 73)
-        Me.TextBox_ps_sl.Margin = New System.Windows.Forms.Padding(2, 2, 2, 2)
-        Me.TextBox_ps_sl.Maximum = New Decimal(New Integer() {99900000, 0, 0, 0})
-        Me.TextBox_ps_sl.Name = "TextBox_ps_sl"
-        Me.TextBox_ps_sl.Size = New System.Drawing.Size(115, 24)
-        Me.TextBox_ps_sl.TabIndex = 63
-        'TextBox_ps_pocet_kontraktu
-        Me.TextBox_ps_pocet_kontraktu.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.NumericUpDown_ps_sl.DecimalPlaces = 5
+        Me.NumericUpDown_ps_sl.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!)
+        Me.NumericUpDown_ps_sl.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown_ps_sl.Location = New System.Drawing.Point(361, 73)
+        Me.NumericUpDown_ps_sl.Margin = New System.Windows.Forms.Padding(2, 2, 2, 2)
+        Me.NumericUpDown_ps_sl.Maximum = New Decimal(New Integer() {99900000, 0, 0, 0})
+        Me.NumericUpDown_ps_sl.Name = "NumericUpDown_ps_sl"
+        Me.NumericUpDown_ps_sl.Size = New System.Drawing.Size(115, 24)
+        Me.NumericUpDown_ps_sl.TabIndex = 63
+        'NumericUpDown_ps_pocet_kontraktu
+        Me.NumericUpDown_ps_pocet_kontraktu.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.TextBox_ps_pocet_kontraktu.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!)
-        Me.TextBox_ps_pocet_kontraktu.Increment = New Decimal(New Integer() {50, 0, 0, 0})
-        Me.TextBox_ps_pocet_kontraktu.Location = New System.Drawing.Point(361, 100)
-        Me.TextBox_ps_pocet_kontraktu.Margin = New System.Windows.Forms.Padding(2, 2, 2, 2)
-        Me.TextBox_ps_pocet_kontraktu.Maximum = New Decimal(New Integer() {99900000, 0, 0, 0})
-        Me.TextBox_ps_pocet_kontraktu.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.TextBox_ps_pocet_kontraktu.Name = "TextBox_ps_pocet_kontraktu"
-        Me.TextBox_ps_pocet_kontraktu.Size = New System.Drawing.Size(115, 24)
-        Me.TextBox_ps_pocet_kontraktu.TabIndex = 64
-        Me.ToolTip1.SetToolTip(Me.TextBox_ps_pocet_kontraktu, "Počet kontraktů zjistíte" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "v MetaTraderu kliknutím" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "pravým tlačítkem myši na" &
+        Me.NumericUpDown_ps_pocet_kontraktu.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!)
+        Me.NumericUpDown_ps_pocet_kontraktu.Increment = New Decimal(New Integer() {50, 0, 0, 0})
+        Me.NumericUpDown_ps_pocet_kontraktu.Location = New System.Drawing.Point(361, 100)
+        Me.NumericUpDown_ps_pocet_kontraktu.Margin = New System.Windows.Forms.Padding(2, 2, 2, 2)
+        Me.NumericUpDown_ps_pocet_kontraktu.Maximum = New Decimal(New Integer() {99900000, 0, 0, 0})
+        Me.NumericUpDown_ps_pocet_kontraktu.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.NumericUpDown_ps_pocet_kontraktu.Name = "NumericUpDown_ps_pocet_kontraktu"
+        Me.NumericUpDown_ps_pocet_kontraktu.Size = New System.Drawing.Size(115, 24)
+        Me.NumericUpDown_ps_pocet_kontraktu.TabIndex = 64
+        Me.ToolTip1.SetToolTip(Me.NumericUpDown_ps_pocet_kontraktu, "Počet kontraktů zjistíte" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "v MetaTraderu kliknutím" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "pravým tlačítkem myši na" &
         Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "instrument a tam zvolíte" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & """Vlastnosti"", řádek ""Velikost" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "kontraktu""."
         )
-        Me.TextBox_ps_pocet_kontraktu.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.NumericUpDown_ps_pocet_kontraktu.Value = New Decimal(New Integer() {1, 0, 0, 0})
         'Label56
         Me.Label56.AutoSize = True
         Me.Label56.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
@@ -2178,16 +2178,16 @@ Partial Class Kalkulator
         Me.Label54.Size = New System.Drawing.Size(71, 18)
         Me.Label54.TabIndex = 21
         Me.Label54.Text = "Stoploss:"
-        'TextBox_ps_instrument
-        Me.TextBox_ps_instrument.BackColor = System.Drawing.SystemColors.Window
-        Me.TextBox_ps_instrument.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.TextBox_ps_instrument.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!)
-        Me.TextBox_ps_instrument.FormattingEnabled = True
-        Me.TextBox_ps_instrument.Items.AddRange(New Object() {"Komodity a Indexy", "Forex"})
-        Me.TextBox_ps_instrument.Location = New System.Drawing.Point(20, 15)
-        Me.TextBox_ps_instrument.Name = "TextBox_ps_instrument"
-        Me.TextBox_ps_instrument.Size = New System.Drawing.Size(159, 26)
-        Me.TextBox_ps_instrument.TabIndex = 59
+        'ComboBox_ps_instrument
+        Me.ComboBox_ps_instrument.BackColor = System.Drawing.SystemColors.Window
+        Me.ComboBox_ps_instrument.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox_ps_instrument.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!)
+        Me.ComboBox_ps_instrument.FormattingEnabled = True
+        Me.ComboBox_ps_instrument.Items.AddRange(New Object() {"Komodity a Indexy", "Forex"})
+        Me.ComboBox_ps_instrument.Location = New System.Drawing.Point(20, 15)
+        Me.ComboBox_ps_instrument.Name = "ComboBox_ps_instrument"
+        Me.ComboBox_ps_instrument.Size = New System.Drawing.Size(159, 26)
+        Me.ComboBox_ps_instrument.TabIndex = 59
         'TabPage_casovapasma
         Me.TabPage_casovapasma.Controls.Add(Me.Label_casovapasma_sydney)
         Me.TabPage_casovapasma.Controls.Add(Me.Label_casovapasma_newyork)
@@ -2318,8 +2318,8 @@ Partial Class Kalkulator
         Me.TabPage_vypocet_risku.PerformLayout()
         Me.GroupBox_vypocet_risku_velikostuctu_sec.ResumeLayout(False)
         Me.GroupBox_vypocet_risku_velikostuctu_sec.PerformLayout()
-        CType(Me.TextBox_vypocet_risku_velikostuctu_sec, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextBox_vypocet_risku_velikostuctu, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown_vypocet_risku_velikostuctu_sec, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown_vypocet_risku_velikostuctu, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage_rrr.ResumeLayout(False)
         Me.TabPage_rrr.PerformLayout()
         Me.TabPage_R.ResumeLayout(False)
@@ -2333,10 +2333,10 @@ Partial Class Kalkulator
         CType(Me.NumericUpDown_prevod_R_jednoR, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage_kelly.ResumeLayout(False)
         Me.TabPage_kelly.PerformLayout()
-        CType(Me.TextBox_kelly_prumerneRRR, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown_kelly_prumerneRRR, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
-        CType(Me.TextBox1_kelly_uspesnost, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown_kelly_uspesnost, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NumericUpDown_kelly_pocet_ziskovych_obchodu, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NumericUpDown_kelly_pocet_ztratovych_obchodu, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage_pivoty.ResumeLayout(False)
@@ -2357,11 +2357,11 @@ Partial Class Kalkulator
         Me.TabPage_ps.ResumeLayout(False)
         Me.TabPage_ps.PerformLayout()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextBox_ps_kurz, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextBox_ps_vstup, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextBox_ps_risk, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextBox_ps_sl, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextBox_ps_pocet_kontraktu, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown_ps_kurz, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown_ps_vstup, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown_ps_risk, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown_ps_sl, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown_ps_pocet_kontraktu, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage_casovapasma.ResumeLayout(False)
         Me.TabPage_casovapasma.PerformLayout()
         Me.ResumeLayout(False)

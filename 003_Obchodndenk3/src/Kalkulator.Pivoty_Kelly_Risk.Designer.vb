@@ -52,8 +52,8 @@ Partial Class Kalkulator
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents TextBox_kelly_prumerneRRR As System.Windows.Forms.NumericUpDown
-    Friend WithEvents TextBox1_kelly_uspesnost As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_kelly_prumerneRRR As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_kelly_uspesnost As System.Windows.Forms.NumericUpDown
     Friend WithEvents TabPage_vypocet_risku As System.Windows.Forms.TabPage
     Friend WithEvents Button_vypocet_risku_copy As System.Windows.Forms.Button
     Friend WithEvents Label_vypocet_risku_mena2 As System.Windows.Forms.Label

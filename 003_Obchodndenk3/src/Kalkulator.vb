@@ -22,14 +22,13 @@ Partial Public Class Kalkulator
     Friend WithEvents LinkLabel4 As LinkLabel
     Friend WithEvents LinkLabel5 As LinkLabel
     ''' <summary>
-    ''' This field and its twin just below are NumericUpDown controls despite their names. Any code
-    ''' that writes a computed amount into them must keep it within Minimum..Maximum or the
-    ''' assignment throws.
+    ''' Any code that writes a computed amount into this field or its twin just below must keep it
+    ''' within Minimum..Maximum or the assignment throws.
     ''' </summary>
-    Friend WithEvents TextBox_vypocet_risku_velikostuctu As NumericUpDown
+    Friend WithEvents NumericUpDown_vypocet_risku_velikostuctu As NumericUpDown
     Friend WithEvents Label_vypocet_risku_mena3 As Label
     Friend WithEvents Label29 As Label
-    Friend WithEvents TextBox_vypocet_risku_velikostuctu_sec As NumericUpDown
+    Friend WithEvents NumericUpDown_vypocet_risku_velikostuctu_sec As NumericUpDown
     Friend WithEvents Button_vypocet_risku_copy_sec As Button
     Friend WithEvents Label_vypocet_risku_mena4 As Label
     Friend WithEvents TextBox_vypocet_risku_riskcastka_sec As TextBox
@@ -42,7 +41,7 @@ Partial Public Class Kalkulator
                                       Label_prevod_R_mena, Label_prevod_R_mena2, Label_prevod_R_mena3, Label_prevod_R_mena4, Label50}
             popisek.Text = mena
         Next
-        With TextBox_vypocet_risku_velikostuctu
+        With NumericUpDown_vypocet_risku_velikostuctu
             .Value = Math.Min(Math.Max(CDec(stav_uctu), .Minimum), .Maximum)
         End With
         NumericUpDown_kelly_pocet_ziskovych_obchodu.Value = CDec(ziskove_obchody)
@@ -98,8 +97,8 @@ Partial Public Class Kalkulator
 
     Private Sub vypocet_risku()
         Dim procento As Double = cislo(text_vyberu(ComboBox_vypocet_risku_riskovane_procento))
-        TextBox_vypocet_risku_riskcastka.Text = Math.Round(TextBox_vypocet_risku_velikostuctu.Value * procento / 100, 2)
-        TextBox_vypocet_risku_riskcastka_sec.Text = Math.Round(TextBox_vypocet_risku_velikostuctu_sec.Value * procento / 100, 2)
+        TextBox_vypocet_risku_riskcastka.Text = Math.Round(NumericUpDown_vypocet_risku_velikostuctu.Value * procento / 100, 2)
+        TextBox_vypocet_risku_riskcastka_sec.Text = Math.Round(NumericUpDown_vypocet_risku_velikostuctu_sec.Value * procento / 100, 2)
     End Sub
 
     'RRR: zaškrtnutá cena se počítá z ostatních dvou
@@ -145,16 +144,16 @@ Partial Public Class Kalkulator
 
     Private Sub vypocet_uspesnosti()
         Dim obchody As Decimal = NumericUpDown_kelly_pocet_ziskovych_obchodu.Value + NumericUpDown_kelly_pocet_ztratovych_obchodu.Value
-        If obchody > 0 Then TextBox1_kelly_uspesnost.Value = Math.Round(NumericUpDown_kelly_pocet_ziskovych_obchodu.Value / obchody * 100, 2)
+        If obchody > 0 Then NumericUpDown_kelly_uspesnost.Value = Math.Round(NumericUpDown_kelly_pocet_ziskovych_obchodu.Value / obchody * 100, 2)
     End Sub
 
-    Private Sub TextBox_kelly_ValueChanged(sender As Object, e As EventArgs) Handles TextBox1_kelly_uspesnost.ValueChanged, TextBox_kelly_prumerneRRR.ValueChanged
+    Private Sub NumericUpDown_kelly_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown_kelly_uspesnost.ValueChanged, NumericUpDown_kelly_prumerneRRR.ValueChanged
         vypocet_kelly()
     End Sub
 
     Private Sub vypocet_kelly()
-        Dim uspesnost As Decimal = TextBox1_kelly_uspesnost.Value / 100
-        Dim rrr As Decimal = TextBox_kelly_prumerneRRR.Value
+        Dim uspesnost As Decimal = NumericUpDown_kelly_uspesnost.Value / 100
+        Dim rrr As Decimal = NumericUpDown_kelly_prumerneRRR.Value
         TextBox2_kelly.Text = If(rrr = 0, "", CStr(Math.Round(CDbl((uspesnost - (1 - uspesnost) / rrr) * 100), 2)))
     End Sub
 
@@ -237,25 +236,25 @@ Partial Public Class Kalkulator
     End Sub
 
     'Position sizing
-    Private Sub TextBox_ps_instrument_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TextBox_ps_instrument.SelectedIndexChanged
-        If CStr(TextBox_ps_instrument.SelectedItem) = "Forex" Then TextBox_ps_pocet_kontraktu.Value = 100000
+    Private Sub ComboBox_ps_instrument_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_ps_instrument.SelectedIndexChanged
+        If CStr(ComboBox_ps_instrument.SelectedItem) = "Forex" Then NumericUpDown_ps_pocet_kontraktu.Value = 100000
     End Sub
 
     Private Sub DataGridView1_Click(sender As Object, e As EventArgs) Handles DataGridView1.Click
         'Kurz se převezme, jen když ho řádek má; jinak se vyplní ručně
         If DataGridView1.CurrentRow IsNot Nothing AndAlso CStr(DataGridView1.CurrentRow.Cells(1).Value) <> "" Then
-            TextBox_ps_kurz.Value = CDec(cislo(CStr(DataGridView1.CurrentRow.Cells(1).Value)))
+            NumericUpDown_ps_kurz.Value = CDec(cislo(CStr(DataGridView1.CurrentRow.Cells(1).Value)))
         End If
     End Sub
 
-    Private Sub TextBox_ps_ValueChanged(sender As Object, e As EventArgs) Handles TextBox_ps_kurz.ValueChanged, TextBox_ps_pocet_kontraktu.ValueChanged,
-            TextBox_ps_risk.ValueChanged, TextBox_ps_sl.ValueChanged, TextBox_ps_vstup.ValueChanged
+    Private Sub NumericUpDown_ps_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown_ps_kurz.ValueChanged, NumericUpDown_ps_pocet_kontraktu.ValueChanged,
+            NumericUpDown_ps_risk.ValueChanged, NumericUpDown_ps_sl.ValueChanged, NumericUpDown_ps_vstup.ValueChanged
         vypocet_lotu()
     End Sub
 
     Private Sub vypocet_lotu()
-        Dim jmenovatel As Decimal = Math.Abs(TextBox_ps_vstup.Value - TextBox_ps_sl.Value) * TextBox_ps_pocet_kontraktu.Value * TextBox_ps_kurz.Value
-        TextBox_ps_Lot.Text = If(jmenovatel = 0, "", CStr(Math.Round(CDbl(TextBox_ps_risk.Value / jmenovatel), 2)))
+        Dim jmenovatel As Decimal = Math.Abs(NumericUpDown_ps_vstup.Value - NumericUpDown_ps_sl.Value) * NumericUpDown_ps_pocet_kontraktu.Value * NumericUpDown_ps_kurz.Value
+        TextBox_ps_Lot.Text = If(jmenovatel = 0, "", CStr(Math.Round(CDbl(NumericUpDown_ps_risk.Value / jmenovatel), 2)))
     End Sub
 
     'Časová pásma

@@ -27,7 +27,7 @@ Public Class KalkulatorTests
         End Using
         stav_uctu = -500
         Using f As Kalkulator = Otevrit()
-            Assert.Equal(0D, f.TextBox_vypocet_risku_velikostuctu.Value)
+            Assert.Equal(0D, f.NumericUpDown_vypocet_risku_velikostuctu.Value)
         End Using
         stav_uctu = 0
     End Sub
@@ -67,8 +67,8 @@ Public Class KalkulatorTests
         Using f As Kalkulator = Otevrit()
             f.NumericUpDown_kelly_pocet_ziskovych_obchodu.Value = 6
             f.NumericUpDown_kelly_pocet_ztratovych_obchodu.Value = 4
-            f.TextBox_kelly_prumerneRRR.Value = 2
-            Assert.Equal(60D, f.TextBox1_kelly_uspesnost.Value)
+            f.NumericUpDown_kelly_prumerneRRR.Value = 2
+            Assert.Equal(60D, f.NumericUpDown_kelly_uspesnost.Value)
             Assert.Equal({40.0}, Hodnoty(f.TextBox2_kelly))
         End Using
     End Sub
@@ -130,9 +130,9 @@ Public Class KalkulatorTests
         End With
         Using f As Kalkulator = Otevrit()
             Assert.Equal({"EURUSD", "DAX30"}, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
-            f.TextBox_ps_instrument.SelectedItem = "Forex"
-            Assert.Equal(100000D, f.TextBox_ps_pocet_kontraktu.Value)
-            f.TextBox_ps_vstup.Value = 1.1D : f.TextBox_ps_sl.Value = 1.095D : f.TextBox_ps_risk.Value = 100
+            f.ComboBox_ps_instrument.SelectedItem = "Forex"
+            Assert.Equal(100000D, f.NumericUpDown_ps_pocet_kontraktu.Value)
+            f.NumericUpDown_ps_vstup.Value = 1.1D : f.NumericUpDown_ps_sl.Value = 1.095D : f.NumericUpDown_ps_risk.Value = 100
             Assert.Equal({0.2}, Hodnoty(f.TextBox_ps_Lot))
         End Using
     End Sub
