@@ -407,8 +407,8 @@ Module Module_Main
         Dim obchody_celkoveRRRz As Double = 0
         Dim pocet_vyberu As Double = 0
         Dim pocet_vkladu As Double = 0
-        Dim cena_instr As Double = 0
-        Dim obchody_instrument As String = ""
+        Dim vysledek_obchodu As Double = 0
+        Dim vysledek_obchodu_text As String = ""
         Dim lot As Double = 0
         Dim MFE_FLOAT As Double = 0
         Dim MFE_scitani As Double = 0
@@ -416,11 +416,11 @@ Module Module_Main
         Dim MAE_FLOAT As Double = 0
         Dim MAE_scitani As Double = 0
         Dim MAE_pocet_obchodu As Double = 0
-        Dim MFE_vysl As Double = 0
-        ' Komise_vysl and Swap_vysl hold the visibility of columns 33 and 34. The excursion
-        ' statistics are gathered only for visible columns.
-        Dim Komise_vysl As Boolean = Main.DataGridView1.Columns(33).Visible
-        Dim Swap_vysl As Boolean = Main.DataGridView1.Columns(34).Visible
+        Dim vstupni_cena As Double = 0
+        ' The excursion statistics are gathered only while the MFE and MAE columns (33, 34) are
+        ' visible.
+        Dim MFE_zobrazeno As Boolean = Main.DataGridView1.Columns(33).Visible
+        Dim MAE_zobrazeno As Boolean = Main.DataGridView1.Columns(34).Visible
         Dim TF_do_statistik As String
         Dim DDI As Integer = 0
         Dim DDztrata As Integer = 0
@@ -486,8 +486,8 @@ Module Module_Main
         ' Both buffers are indexed by grid row. Rows that are hidden, deposits, withdrawals or
         ' have no instrument leave Nothing and 0. With zero rows the bound is -1, which gives
         ' empty arrays.
-        Dim buf_FMP_array(Main.DataGridView1.Rows.Count - 1) As String
-        Dim buf_RRRz_array(Main.DataGridView1.Rows.Count - 1) As Double
+        Dim buf_instrumenty_array(Main.DataGridView1.Rows.Count - 1) As String
+        Dim buf_zisky_array(Main.DataGridView1.Rows.Count - 1) As Double
 
 
         For RamecCyklu As Integer = 0 To 14 Step 1 'nulovani casovych ramcu
@@ -513,15 +513,15 @@ Module Module_Main
                 ' Val reads only "." as the decimal point, so the comma is replaced first:
                 ' "-12,50" gives -12.5. An empty cell gives 0, and Val stops at the first
                 ' character it cannot read.
-                cena_instr = CDbl(Val(Replace(Main.DataGridView1.Rows(i).Cells(21).Value, ",", ".")))
-                obchody_instrument = CStr(Main.DataGridView1.Rows(i).Cells(21).Value)
+                vysledek_obchodu = CDbl(Val(Replace(Main.DataGridView1.Rows(i).Cells(21).Value, ",", ".")))
+                vysledek_obchodu_text = CStr(Main.DataGridView1.Rows(i).Cells(21).Value)
                 lot = CDbl(Val(Replace(Main.DataGridView1.Rows(i).Cells(15).Value, ",", ".")))
                 ' An empty open-price cell also equals Nothing here, so the order price in column
                 ' 7 becomes the reference for MFE and MAE.
                 If Main.DataGridView1.Rows.Item(i).Cells(12).Value = Nothing Then
-                    MFE_vysl = CDbl(Val(Replace(Main.DataGridView1.Rows(i).Cells(7).Value, ",", ".")))
+                    vstupni_cena = CDbl(Val(Replace(Main.DataGridView1.Rows(i).Cells(7).Value, ",", ".")))
                 Else
-                    MFE_vysl = CDbl(Val(Replace(Main.DataGridView1.Rows(i).Cells(12).Value, ",", ".")))
+                    vstupni_cena = CDbl(Val(Replace(Main.DataGridView1.Rows(i).Cells(12).Value, ",", ".")))
                 End If
 
                 ' The order type decides the rest: a "B" or "S" prefix counts as buy or sell, and
@@ -566,19 +566,19 @@ Module Module_Main
                 Try
                     If text.StartsWith("B") Then
                         Buy_obchody(0) += 1
-                        Buy_obchody(1) += cena_instr
+                        Buy_obchody(1) += vysledek_obchodu
                     ElseIf text.StartsWith("S") Then
                         Sell_obchody(0) += 1
-                        Sell_obchody(1) += cena_instr
+                        Sell_obchody(1) += vysledek_obchodu
                     End If
                 Catch
                 End Try
 
-                If Komise_vysl = True Then
+                If MFE_zobrazeno = True Then
                     If Main.DataGridView1.Rows(i).Cells(33).Value <> "" Then
                         ' The distance is taken without sign. Example: reference 1.1000 and MFE
                         ' 1.1050 give 0.005.
-                        MFE_FLOAT = MFE_vysl - CDbl(Val(Replace(Main.DataGridView1.Rows.Item(i).Cells(33).Value, ",", "."))) 'odecteni floatu
+                        MFE_FLOAT = vstupni_cena - CDbl(Val(Replace(Main.DataGridView1.Rows.Item(i).Cells(33).Value, ",", "."))) 'odecteni floatu
                         MFE_FLOAT = Math.Abs(MFE_FLOAT)
                         MFE_pocet_obchodu += 1
                         MFE_scitani += MFE_FLOAT
@@ -596,9 +596,9 @@ Module Module_Main
                     End If
                 End If
 
-                If Swap_vysl = True Then
+                If MAE_zobrazeno = True Then
                     If Main.DataGridView1.Rows(i).Cells(34).Value <> "" Then
-                        MAE_FLOAT = MFE_vysl - CDbl(Val(Replace(Main.DataGridView1.Rows.Item(i).Cells(34).Value, ",", "."))) 'odecteni floatu
+                        MAE_FLOAT = vstupni_cena - CDbl(Val(Replace(Main.DataGridView1.Rows.Item(i).Cells(34).Value, ",", "."))) 'odecteni floatu
                         ' MAE is always stored as negative. Example: reference 1.1000 and MAE
                         ' 1.0980 give -0.002. nejvetsi_MAE is the most negative, and nejmensi_MAE
                         ' is the closest to zero without being zero.
@@ -626,10 +626,10 @@ Module Module_Main
                 ' in commission, swap and pocet_polozek.
                 If text = "Výběr" Then 'scitani celkovych vyberu
                     pocet_vyberu += 1
-                    celkove_vyberu += cena_instr
+                    celkove_vyberu += vysledek_obchodu
                 ElseIf text = "Vklad" Then 'scitani celkovych vkladu
                     pocet_vkladu += 1
-                    celkove_vkladu += cena_instr
+                    celkove_vkladu += vysledek_obchodu
                 Else
 
                     ' Sums include zero and negative RRR. The averages use only the positive ones:
@@ -657,24 +657,24 @@ Module Module_Main
                     Else
                         ' Instrument names are upper-cased, so "eurusd" and "EURUSD" fall into one
                         ' group.
-                        buf_FMP_array(i) = UCase(Main.DataGridView1.Rows(i).Cells(3).Value) 'zjisteni instrumentu
+                        buf_instrumenty_array(i) = UCase(Main.DataGridView1.Rows(i).Cells(3).Value) 'zjisteni instrumentu
                         ' Holds the row's result from column 21, summed per instrument below.
-                        buf_RRRz_array(i) = cena_instr
+                        buf_zisky_array(i) = vysledek_obchodu
                     End If
 
-                    If obchody_instrument > "0" Then 'zjisteni vysledek
+                    If vysledek_obchodu_text > "0" Then 'zjisteni vysledek
                         ' The string is compared with the Double band bounds as a number. With a
                         ' band of -50..50, a result of 30 counts as BE rather than a win, yet
                         ' still sets the largest win and the winning run.
-                        If nezahrnovat_neziskove = True And obchody_instrument >= nezahrnovat_neziskove_minus And obchody_instrument <= nezahrnovat_neziskove_plus Then
+                        If nezahrnovat_neziskove = True And vysledek_obchodu_text >= nezahrnovat_neziskove_minus And vysledek_obchodu_text <= nezahrnovat_neziskove_plus Then
                             obchody_be += 1
                         Else
                             ziskove_obchody = ziskove_obchody + 1
                         End If 'konec zjisteni vysledek
 
-                        If cena_instr > nejvetsi_zisk Then 'zjisteni nejvetsiho zisku
-                            nejvetsi_zisk_vysledek = cena_instr
-                            nejvetsi_zisk = cena_instr
+                        If vysledek_obchodu > nejvetsi_zisk Then 'zjisteni nejvetsiho zisku
+                            nejvetsi_zisk_vysledek = vysledek_obchodu
+                            nejvetsi_zisk = vysledek_obchodu
                         End If
                         ' A win ends the current losing run, and a loss ends the current winning
                         ' run. A result of "0" or empty changes neither run.
@@ -682,21 +682,21 @@ Module Module_Main
                         DD = 0
                         DD_aktualni = 0
                         DUI += 1
-                        DD_zisk = DD_zisk + cena_instr 'hodnota zisku pro zisk obchodu
-                    ElseIf obchody_instrument < "0" And obchody_instrument <> "" Then 'zjisteni vysledek
-                        If nezahrnovat_neziskove = True And obchody_instrument >= nezahrnovat_neziskove_minus And obchody_instrument <= nezahrnovat_neziskove_plus Then
+                        DD_zisk = DD_zisk + vysledek_obchodu 'hodnota zisku pro zisk obchodu
+                    ElseIf vysledek_obchodu_text < "0" And vysledek_obchodu_text <> "" Then 'zjisteni vysledek
+                        If nezahrnovat_neziskove = True And vysledek_obchodu_text >= nezahrnovat_neziskove_minus And vysledek_obchodu_text <= nezahrnovat_neziskove_plus Then
                             obchody_be += 1
                         Else
                             ztratove_obchody = ztratove_obchody + 1
                         End If 'konec zjisteni vysledek
 
-                        If cena_instr < nejvetsi_ztrata Then 'zjisteni nejvetsiho zisku
-                            nejvetsi_ztrata_vysledek = cena_instr
-                            nejvetsi_ztrata = cena_instr
+                        If vysledek_obchodu < nejvetsi_ztrata Then 'zjisteni nejvetsiho zisku
+                            nejvetsi_ztrata_vysledek = vysledek_obchodu
+                            nejvetsi_ztrata = vysledek_obchodu
                         End If
 
                         DDI += 1
-                        DD = DD + cena_instr
+                        DD = DD + vysledek_obchodu
                         DUI = 0
                         DD_zisk = 0
                         DU_aktualni = 0
@@ -739,18 +739,18 @@ Module Module_Main
                     ' Cumulative result of trades, with deposits excluded. Each point is coloured
                     ' by the sign of the running total, not of the trade: +100 then -150 gives 100
                     ' in the profit colour and -50 in the loss colour.
-                    scitani_ceny = scitani_ceny + cena_instr
+                    scitani_ceny = scitani_ceny + vysledek_obchodu
                     Main.Chart_equity.Series(0).Points.AddY(Math.Round(scitani_ceny, 2))
                     Main.Chart_statistiky_equity.Series(0).Points.AddY(Math.Round(scitani_ceny, 2))
-                    Dim scitani_gridview As Integer = Main.Chart_equity.Series(0).Points.Count - 1
+                    Dim posledni_bod As Integer = Main.Chart_equity.Series(0).Points.Count - 1
                     ' Both charts were cleared together and receive the same points, so the index
                     ' from Chart_equity also fits Chart_statistiky_equity.
                     If scitani_ceny >= 0 Then
-                        Main.Chart_equity.Series(0).Points.Item(scitani_gridview).Color = color_ziskovyobchod
-                        Main.Chart_statistiky_equity.Series(0).Points.Item(scitani_gridview).Color = color_ziskovyobchod
+                        Main.Chart_equity.Series(0).Points.Item(posledni_bod).Color = color_ziskovyobchod
+                        Main.Chart_statistiky_equity.Series(0).Points.Item(posledni_bod).Color = color_ziskovyobchod
                     ElseIf scitani_ceny < 0 Then
-                        Main.Chart_equity.Series(0).Points.Item(scitani_gridview).Color = color_ztratovyobchod
-                        Main.Chart_statistiky_equity.Series(0).Points.Item(scitani_gridview).Color = color_ztratovyobchod
+                        Main.Chart_equity.Series(0).Points.Item(posledni_bod).Color = color_ztratovyobchod
+                        Main.Chart_statistiky_equity.Series(0).Points.Item(posledni_bod).Color = color_ztratovyobchod
                     End If
 
                     Try
@@ -761,9 +761,9 @@ Module Module_Main
                     End Try
 
                     ' Any text in the cancel-time column counts the row as a cancelled order.
-                    Dim text_deniku As String = Main.DataGridView1.Rows(i).Cells(16).Value
+                    Dim cas_zruseni As String = Main.DataGridView1.Rows(i).Cells(16).Value
 
-                    If text_deniku <> "" Then
+                    If cas_zruseni <> "" Then
                         zrusene_prikazy += 1
                     End If
                 End If
@@ -933,7 +933,7 @@ Module Module_Main
         End Try
 
         ' Rows without an instrument contribute Nothing, which sorts before every name.
-        Dim uniqueArray As String() = buf_FMP_array.Distinct.ToArray
+        Dim uniqueArray As String() = buf_instrumenty_array.Distinct.ToArray
         Array.Sort(uniqueArray) 'serazeni instrumentu podle abecedu
         For i = 0 To uniqueArray.Count - 1 'jednotlive instrumenty
             If uniqueArray(i) = Nothing Then
@@ -949,10 +949,10 @@ Module Module_Main
         ' Every distinct name is compared with every row, so the cost grows with instruments times
         ' rows.
         For i = 0 To uniqueArray.Count - 1 'jednotlive instrumenty
-            For j = 0 To buf_FMP_array.Count - 1 'kolik je celkove instrumentu
-                If uniqueArray(i) = buf_FMP_array(j) Then                          'kolik je jednotlivych instrumentu
+            For j = 0 To buf_instrumenty_array.Count - 1 'kolik je celkove instrumentu
+                If uniqueArray(i) = buf_instrumenty_array(j) Then                          'kolik je jednotlivych instrumentu
                     instrumenty_pocet(i) += 1
-                    instrumenty_zisk(i) += buf_RRRz_array(j)
+                    instrumenty_zisk(i) += buf_zisky_array(j)
                 End If
             Next
         Next 'jednotlive instrumenty
