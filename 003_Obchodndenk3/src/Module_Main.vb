@@ -513,15 +513,15 @@ Module Module_Main
                 ' Val reads only "." as the decimal point, so the comma is replaced first:
                 ' "-12,50" gives -12.5. An empty cell gives 0, and Val stops at the first
                 ' character it cannot read.
-                vysledek_obchodu = CDbl(Val(Replace(Main.DataGridView1.Rows(i).Cells(21).Value, ",", ".")))
+                vysledek_obchodu = Val(Replace(Main.DataGridView1.Rows(i).Cells(21).Value, ",", "."))
                 vysledek_obchodu_text = CStr(Main.DataGridView1.Rows(i).Cells(21).Value)
-                lot = CDbl(Val(Replace(Main.DataGridView1.Rows(i).Cells(15).Value, ",", ".")))
+                lot = Val(Replace(Main.DataGridView1.Rows(i).Cells(15).Value, ",", "."))
                 ' An empty open-price cell also equals Nothing here, so the order price in column
                 ' 7 becomes the reference for MFE and MAE.
                 If Main.DataGridView1.Rows.Item(i).Cells(12).Value = Nothing Then
-                    vstupni_cena = CDbl(Val(Replace(Main.DataGridView1.Rows(i).Cells(7).Value, ",", ".")))
+                    vstupni_cena = Val(Replace(Main.DataGridView1.Rows(i).Cells(7).Value, ",", "."))
                 Else
-                    vstupni_cena = CDbl(Val(Replace(Main.DataGridView1.Rows(i).Cells(12).Value, ",", ".")))
+                    vstupni_cena = Val(Replace(Main.DataGridView1.Rows(i).Cells(12).Value, ",", "."))
                 End If
 
                 ' The order type decides the rest: a "B" or "S" prefix counts as buy or sell, and
@@ -578,7 +578,7 @@ Module Module_Main
                     If Main.DataGridView1.Rows(i).Cells(33).Value <> "" Then
                         ' The distance is taken without sign. Example: reference 1.1000 and MFE
                         ' 1.1050 give 0.005.
-                        MFE_FLOAT = vstupni_cena - CDbl(Val(Replace(Main.DataGridView1.Rows.Item(i).Cells(33).Value, ",", "."))) 'odecteni floatu
+                        MFE_FLOAT = vstupni_cena - Val(Replace(Main.DataGridView1.Rows.Item(i).Cells(33).Value, ",", ".")) 'odecteni floatu
                         MFE_FLOAT = Math.Abs(MFE_FLOAT)
                         MFE_pocet_obchodu += 1
                         MFE_scitani += MFE_FLOAT
@@ -598,7 +598,7 @@ Module Module_Main
 
                 If MAE_zobrazeno = True Then
                     If Main.DataGridView1.Rows(i).Cells(34).Value <> "" Then
-                        MAE_FLOAT = vstupni_cena - CDbl(Val(Replace(Main.DataGridView1.Rows.Item(i).Cells(34).Value, ",", "."))) 'odecteni floatu
+                        MAE_FLOAT = vstupni_cena - Val(Replace(Main.DataGridView1.Rows.Item(i).Cells(34).Value, ",", ".")) 'odecteni floatu
                         ' MAE is always stored as negative. Example: reference 1.1000 and MAE
                         ' 1.0980 give -0.002. nejvetsi_MAE is the most negative, and nejmensi_MAE
                         ' is the closest to zero without being zero.
@@ -634,22 +634,22 @@ Module Module_Main
 
                     ' Sums include zero and negative RRR. The averages use only the positive ones:
                     ' RRR 2, 0 and 3 sum to 5 and average 2.5.
-                    scitani_rrr += CDbl(Val(Replace(Main.DataGridView1.Rows(i).Cells(10).Value, ",", ".")))
-                    scitani_rrrz += CDbl(Val(Replace(Main.DataGridView1.Rows(i).Cells(36).Value, ",", ".")))
-                    RRR_median = RRR_median & "|" & CDbl(Val((Replace(Main.DataGridView1.Rows.Item(i).Cells(10).Value, ",", "."))))
-                    RRRz_median = RRRz_median & "|" & CDbl(Val(Replace(Main.DataGridView1.Rows.Item(i).Cells(36).Value, ",", ".")))
+                    scitani_rrr += Val(Replace(Main.DataGridView1.Rows(i).Cells(10).Value, ",", "."))
+                    scitani_rrrz += Val(Replace(Main.DataGridView1.Rows(i).Cells(36).Value, ",", "."))
+                    RRR_median = RRR_median & "|" & Val(Replace(Main.DataGridView1.Rows.Item(i).Cells(10).Value, ",", "."))
+                    RRRz_median = RRRz_median & "|" & Val(Replace(Main.DataGridView1.Rows.Item(i).Cells(36).Value, ",", "."))
 
                     soucetLot += lot
                     If lot > 0 Then PocetLot += 1
-                    If CDbl(Val(Replace(Main.DataGridView1.Rows(i).Cells(10).Value, ",", "."))) <= 0 Then
+                    If Val(Replace(Main.DataGridView1.Rows(i).Cells(10).Value, ",", ".")) <= 0 Then
                     Else 'vypocet hodnoty RRR
-                        obchody_celkoveRRR = obchody_celkoveRRR + CDbl(Val(Replace(Main.DataGridView1.Rows(i).Cells(10).Value, ",", ".")))
+                        obchody_celkoveRRR = obchody_celkoveRRR + Val(Replace(Main.DataGridView1.Rows(i).Cells(10).Value, ",", "."))
                         obchody_celkove_ziskove_RRR += 1
                     End If
 
-                    If CDbl(Val(Replace(Main.DataGridView1.Rows(i).Cells(36).Value, ",", "."))) <= 0 Then
+                    If Val(Replace(Main.DataGridView1.Rows(i).Cells(36).Value, ",", ".")) <= 0 Then
                     Else 'vypocet hodnoty RRRz
-                        obchody_celkoveRRRz = obchody_celkoveRRRz + CDbl(Val(Replace(Main.DataGridView1.Rows(i).Cells(36).Value, ",", ".")))
+                        obchody_celkoveRRRz = obchody_celkoveRRRz + Val(Replace(Main.DataGridView1.Rows(i).Cells(36).Value, ",", "."))
                         obchody_celkove_ziskove_RRRz += 1
                     End If
 
@@ -755,7 +755,7 @@ Module Module_Main
 
                     Try
                         If Not Main.DataGridView1.Rows(i).Cells(36).Value = "" Then
-                            Main.Chart_statistiky_rrr.Series(0).Points.AddY(Math.Round(CDbl(Val(Replace(Main.DataGridView1.Rows(i).Cells(36).Value, ",", "."))), 2))
+                            Main.Chart_statistiky_rrr.Series(0).Points.AddY(Math.Round(Val(Replace(Main.DataGridView1.Rows(i).Cells(36).Value, ",", ".")), 2))
                         End If
                     Catch
                     End Try
@@ -769,8 +769,8 @@ Module Module_Main
                 End If
 
                 ' Summed over every visible row, including deposits and withdrawals.
-                naklady_scitani_komise += CDbl(Val(Replace(Main.DataGridView1.Rows(i).Cells(18).Value, ",", "."))) 'scitani komise
-                naklady_scitani_swap += CDbl(Val(Replace(Main.DataGridView1.Rows(i).Cells(19).Value, ",", "."))) 'scitani swapu
+                naklady_scitani_komise += Val(Replace(Main.DataGridView1.Rows(i).Cells(18).Value, ",", ".")) 'scitani komise
+                naklady_scitani_swap += Val(Replace(Main.DataGridView1.Rows(i).Cells(19).Value, ",", ".")) 'scitani swapu
 
                 pocet_polozek += 1 'zjisteni poctu vsech obchodu
 
@@ -1129,7 +1129,7 @@ Module Module_Main
                         ' "> 100" against 100 once the spaces are removed. The cell text is converted with the
                         ' current culture, and text that is not a number throws here outside the
                         ' Try.
-                        If Main.DataGridView1.Rows(i).Cells(sloupec_cislo).Value <= CDbl(Val(Main.HledatToolStripTextBox.Text.Remove(0, 1).Replace(" ", "").Replace(",", "."))) Then
+                        If Main.DataGridView1.Rows(i).Cells(sloupec_cislo).Value <= Val(Main.HledatToolStripTextBox.Text.Remove(0, 1).Replace(" ", "").Replace(",", ".")) Then
                         Else
                             Try
                                 Main.DataGridView1.Rows(i).Visible = False
@@ -1137,7 +1137,7 @@ Module Module_Main
                             End Try
                         End If
                     ElseIf hledat_podminky = ">" Then
-                        If Main.DataGridView1.Rows(i).Cells(sloupec_cislo).Value >= CDbl(Val(Main.HledatToolStripTextBox.Text.Remove(0, 1).Replace(" ", "").Replace(",", "."))) Then
+                        If Main.DataGridView1.Rows(i).Cells(sloupec_cislo).Value >= Val(Main.HledatToolStripTextBox.Text.Remove(0, 1).Replace(" ", "").Replace(",", ".")) Then
                         Else
                             Try
                                 Main.DataGridView1.Rows(i).Visible = False
