@@ -12,9 +12,8 @@ Module Modul
        ByVal lpFileName As String) _
     As Integer
     Sub writeIni(ByVal iniFileName As String, ByVal Section As String, ByVal ParamName As String, ByVal ParamVal As String)
-        Dim Result As Integer
-        Result = WritePrivateProfileString(Section, ParamName, ParamVal,
-                                           iniFileName)
+        WritePrivateProfileString(Section, ParamName, ParamVal,
+                                  iniFileName)
     End Sub
     Function ReadIni(ByVal IniFileName As String,
            ByVal Section As String, ByVal ParamName As String,

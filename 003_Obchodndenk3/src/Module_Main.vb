@@ -161,13 +161,12 @@ Module Module_Main
     ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
 
     ''' <summary>
-    ''' The API result is stored in Result but never inspected. Callers pass numbers and Booleans,
+    ''' The API result is not inspected. Callers pass numbers and Booleans,
     ''' which are converted to text in the current culture, e.g. a Double balance 1234.5 is written
     ''' as "1234,5" on a Czech system.
     ''' </summary>
     Public Sub writeIni(iniFileName As String, Section As String, ParamName As String, ParamVal As String)
-        Dim Result As Integer
-        Result = WritePrivateProfileString(Section, ParamName, ParamVal, iniFileName)
+        WritePrivateProfileString(Section, ParamName, ParamVal, iniFileName)
     End Sub
 
     ''' <summary>
