@@ -8,10 +8,10 @@ Module Module_Graf
             ' The saved interval, default "D", is kept only when column 4 matches none of the
             ' cases below.
             Dim Interval As String = ReadIni(aktualni_database_cesta & "/Database.od3", "Grafy", "Interval", "D")
-            Dim Zaloha1 As String = Main.DataGridView1(4, Main.DataGridView1.CurrentRow.Index).Value 'Interval
+            Dim casovy_ramec As String = Main.DataGridView1(4, Main.DataGridView1.CurrentRow.Index).Value 'Interval
             ' Timeframes with no exact widget code drop to the next lower one, e.g. "45 M" gives
-            ' "30", "5 H" and "6 H" give "240", "1 MN" gives "W" and "30 S" gives "1".
-            Select Case Zaloha1
+            ' "30", "5 H" and "6 H" give "240", "1 MN" gives "W"; "30 S", below the smallest, gives "1".
+            Select Case casovy_ramec
                 Case "30 S" : Interval = "1"
                 Case "1 M" : Interval = "1"
                 Case "3 M" : Interval = "3"
@@ -31,7 +31,7 @@ Module Module_Graf
             Dim Timezone As String = ReadIni(aktualni_database_cesta & "/Database.od3", "Grafy", "Timezone", "Europe/Belgrade")
             '========================TELO GRAFU==========================================
             'TELO GRAFU
-            Dim TelaukGrafu As String = "<head><title>GRAF</title></head>" +
+            Dim TeloGrafu As String = "<head><title>GRAF</title></head>" +
                                         "<!-- TradingView Widget BEGIN -->" +
                                         "<div class=""tradingview-widget-container"">" +
                                         "<div id=""tradingview_f9ce5""></div>" +
@@ -58,13 +58,13 @@ Module Module_Graf
                                         "<!-- TradingView Widget END -->"
             ' The symbol comes from Graphs.od3, keyed by the row's column 3 value. An unlisted key
             ' gives an empty symbol.
-            Dim newscript_TV As String = ReadIni(Application.StartupPath + "/Graphs.od3", "Grafy", Main.DataGridView1(3, Main.DataGridView1.CurrentRow.Index).Value, "")
+            Dim symbol_TV As String = ReadIni(Application.StartupPath + "/Graphs.od3", "Grafy", Main.DataGridView1(3, Main.DataGridView1.CurrentRow.Index).Value, "")
 
             'UK=======REFRESH==================
             Dim path As String = Application.StartupPath + "\Graph.htm"
             ' File.Create overwrites Graph.htm, so each call replaces the previous chart.
             Dim fs As System.IO.FileStream = System.IO.File.Create(path)
-            Dim fullText As Byte() = (New System.Text.UTF8Encoding(True)).GetBytes(TelaukGrafu + newscript_TV + Telofootr)
+            Dim fullText As Byte() = (New System.Text.UTF8Encoding(True)).GetBytes(TeloGrafu + symbol_TV + Telofootr)
             fs.Write(fullText, 0, fullText.Length)
             fs.Close()
 
