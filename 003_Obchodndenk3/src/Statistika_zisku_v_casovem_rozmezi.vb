@@ -21,11 +21,11 @@ Public Class Statistika_zisku_v_casovem_rozmezi
 
         Chart1.Series(0).Points.Clear() 'Smazani stareho grafu
 
-        Dim rowcount As Integer = Main.DataGridView1.Rows.Count - 1 'Vypocet zisku    
+        Dim posledni_radek As Integer = Main.DataGridView1.Rows.Count - 1 'Vypocet zisku    
 
         Dim obchodni_cas As Date
 
-        For i As Integer = 0 To rowcount Step 1
+        For i As Integer = 0 To posledni_radek Step 1
 
             If Not Main.DataGridView1.Rows(i).Cells(Combo).Value = "" Then
                 obchodni_cas = CDate(Main.DataGridView1.Rows(i).Cells(Combo).Value) 'porovnat s datem v intervalu
@@ -93,7 +93,7 @@ Public Class Statistika_zisku_v_casovem_rozmezi
             If obchodni_cas >= DateTimePicker1.Value And obchodni_cas <= DateTimePicker2.Value Then
 
                 If Not ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vyslednyzisk", "") = "" And ReadIni(aktualni_database_cesta & "/Database.od3", i, "Delete", "0") = 0 Then 'Overeni zda doslo k predcasnemu uzavreni obchodu
-                    If ReadIni(aktualni_database_cesta & "/Database.od3", i, "Delete", "0") = 0 Then Main.DataGridView1.Rows.Add(i, "", "", ReadIni(aktualni_database_cesta & "/Database.od3", i, "Instrument", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "TF", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Typpokynu", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Caszadaniprikazu", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Cenaprikazu", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "SL", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "TP", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "RRR", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Casotevreni", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Cenaotevreni", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Casuzavreni", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Cenauzavreni", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Lot", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Caszrusenipokynu", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Pips", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Komise", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Swap", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Zisk", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vyslednyzisk", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Tag", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Poznamka", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni1", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni2", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni3", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni4", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni5", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni6", ""))
+                    Main.DataGridView1.Rows.Add(i, "", "", ReadIni(aktualni_database_cesta & "/Database.od3", i, "Instrument", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "TF", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Typpokynu", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Caszadaniprikazu", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Cenaprikazu", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "SL", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "TP", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "RRR", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Casotevreni", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Cenaotevreni", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Casuzavreni", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Cenauzavreni", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Lot", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Caszrusenipokynu", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Pips", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Komise", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Swap", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Zisk", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vyslednyzisk", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Tag", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Poznamka", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni1", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni2", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni3", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni4", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni5", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni6", ""))
                     rada = ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vyslednyzisk", "")
                     ft = ft + rada
                     Chart1.Series(0).Points.AddY(Math.Round(ft, 2))
@@ -113,25 +113,25 @@ Public Class Statistika_zisku_v_casovem_rozmezi
         ComboBox_dny.SelectedIndex = ReadIni(aktualni_database_cesta & "/Database.od3", "Statistika_zisku_v_casovem_rozmezi", "Dny_denvtydnu", 1)
         ComboBox_dny_vypocet.SelectedIndex = ReadIni(aktualni_database_cesta & "/Database.od3", "Statistika_zisku_v_casovem_rozmezi", "Dny_vypocet", 2)
 
-        Dim BranchNumber As Integer = 0
+        Dim radek As Integer = 0
         Dim rada As Double = 0
         Dim ft As Double = 0
 
         Chart1.Series(0).Points.Clear() 'Smazani stareho grafu
 
-        While Not BranchNumber = Main.DataGridView1.Rows.Count - 1
+        While Not radek = Main.DataGridView1.Rows.Count - 1
             Try
-                If Main.DataGridView1.Rows(BranchNumber).Cells(21).Value.ToString <> "" And Not Main.DataGridView1.Rows(BranchNumber).Cells(5).Value = "Vklad" And Not Main.DataGridView1.Rows(BranchNumber).Cells(5).Value = "Výběr" Then
-                    rada = Main.DataGridView1.Rows(BranchNumber).Cells(21).Value
+                If Main.DataGridView1.Rows(radek).Cells(21).Value.ToString <> "" And Not Main.DataGridView1.Rows(radek).Cells(5).Value = "Vklad" And Not Main.DataGridView1.Rows(radek).Cells(5).Value = "Výběr" Then
+                    rada = Main.DataGridView1.Rows(radek).Cells(21).Value
                 Else
                     rada = 0
                 End If
                 ft = ft + rada
                 Chart1.Series(0).Points.AddY(Math.Round(ft, 2))
-            Catch Poo As Exception
+            Catch
 
             End Try
-            BranchNumber = BranchNumber + 1
+            radek = radek + 1
         End While
 
     End Sub
@@ -183,10 +183,10 @@ Public Class Statistika_zisku_v_casovem_rozmezi
 
         ElseIf ComboBox_historie.SelectedIndex = 2 Then
 
-            Dim Pweek As Date = Now
-            Dim PfirstDayOfMonth As New DateTime(Pweek.Year, Pweek.Month, 1)
+            Dim nyni As Date = Now
+            Dim firstDayOfMonth As New DateTime(nyni.Year, nyni.Month, 1)
 
-            DateTimePicker1.Value = PfirstDayOfMonth
+            DateTimePicker1.Value = firstDayOfMonth
             DateTimePicker2.Value = Now
 
         ElseIf ComboBox_historie.SelectedIndex = 3 Then
@@ -240,14 +240,14 @@ Public Class Statistika_zisku_v_casovem_rozmezi
 
             Dim dayOfWeek As Integer
 
-            dayOfWeek = DateTime.Parse(obchodni_cas).DayOfWeek
+            dayOfWeek = obchodni_cas.DayOfWeek
 
             ' A record without that time (the placeholder year 1000) has no weekday.
             If dayOfWeek = ComboBox_dny.SelectedIndex And obchodni_cas.Year <> 1000 Then
 
                 If Not ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vyslednyzisk", "") = "" And ReadIni(aktualni_database_cesta & "/Database.od3", i, "Delete", "0") = 0 Then 'Overeni zda doslo k predcasnemu uzavreni obchodu
 
-                    If ReadIni(aktualni_database_cesta & "/Database.od3", i, "Delete", "0") = 0 Then Main.DataGridView1.Rows.Add(i, "", "", ReadIni(aktualni_database_cesta & "/Database.od3", i, "Instrument", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "TF", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Typpokynu", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Caszadaniprikazu", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Cenaprikazu", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "SL", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "TP", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "RRR", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Casotevreni", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Cenaotevreni", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Casuzavreni", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Cenauzavreni", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Lot", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Caszrusenipokynu", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Pips", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Komise", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Swap", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Zisk", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vyslednyzisk", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Tag", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Poznamka", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni1", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni2", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni3", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni4", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni5", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni6", ""))
+                    Main.DataGridView1.Rows.Add(i, "", "", ReadIni(aktualni_database_cesta & "/Database.od3", i, "Instrument", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "TF", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Typpokynu", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Caszadaniprikazu", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Cenaprikazu", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "SL", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "TP", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "RRR", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Casotevreni", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Cenaotevreni", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Casuzavreni", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Cenauzavreni", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Lot", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Caszrusenipokynu", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Pips", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Komise", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Swap", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Zisk", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vyslednyzisk", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Tag", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Poznamka", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni1", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni2", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni3", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni4", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni5", ""), ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vlastni6", ""))
                     rada = ReadIni(aktualni_database_cesta & "/Database.od3", i, "Vyslednyzisk", "")
                     ft = ft + rada
                     Chart1.Series(0).Points.AddY(Math.Round(ft, 2))
