@@ -7,38 +7,38 @@ Public Class Naklady
     Private Sub Naklady_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim x As Integer = 0
         Dim total_zisk As Double = 0
-        Dim y As Double = 0
+        Dim zisk_radku As Double = 0
         Dim komise As Double = 0
-        Dim a As Double = 0
+        Dim komise_radku As Double = 0
         Dim swap As Double = 0
-        Dim c As Double = 0
+        Dim swap_radku As Double = 0
         ' The last grid row is left out of both the sums and the divisor for the averages. With
         ' exactly one row, pocet is 0 and the averages show 0.
         Dim pocet As Double = Main.DataGridView1.Rows.Count - 1
         Do Until x = pocet
             ' An empty (Nothing) cell reads as 0; a value that is no number adds 0, not the previous row's.
-            y = 0 : a = 0 : c = 0
+            zisk_radku = 0 : komise_radku = 0 : swap_radku = 0
             Try
                 If Main.DataGridView1.Rows(x).Cells(21).Value & "" <> "" Then
-                    y = Main.DataGridView1.Rows(x).Cells(21).Value
+                    zisk_radku = Main.DataGridView1.Rows(x).Cells(21).Value
                 Else
-                    y = 0
+                    zisk_radku = 0
                 End If
                 If Main.DataGridView1.Rows(x).Cells(18).Value & "" <> "" Then
-                    a = Main.DataGridView1.Rows(x).Cells(18).Value.ToString
+                    komise_radku = Main.DataGridView1.Rows(x).Cells(18).Value
                 Else
-                    a = 0
+                    komise_radku = 0
                 End If
                 If Main.DataGridView1.Rows(x).Cells(19).Value & "" <> "" Then
-                    c = Main.DataGridView1.Rows(x).Cells(19).Value.ToString
+                    swap_radku = Main.DataGridView1.Rows(x).Cells(19).Value
                 Else
-                    c = 0
+                    swap_radku = 0
                 End If
             Catch
             End Try
-            total_zisk = total_zisk + y
-            komise = komise + a
-            swap = swap + c
+            total_zisk = total_zisk + zisk_radku
+            komise = komise + komise_radku
+            swap = swap + swap_radku
             x = x + 1
         Loop
 
