@@ -108,7 +108,7 @@ Public Class Checklist
         ' Load window position from application settings and check it falls within a valid desktop area
         Dim pt As Point = My.Settings.CheckWindowLocation
         ' (-1, -1) means no position has been saved yet, and the designer placement is kept.
-        If pt.X = -1 And pt.Y = -1 Then Return ' no previous position stored
+        If pt.X = -1 And pt.Y = -1 Then Return
         Dim LocationOK As Boolean = False
         For Each s As Screen In Screen.AllScreens
             ' The saved position is used only if its top-left point lies on a connected screen.
@@ -135,7 +135,6 @@ Public Class Checklist
     End Sub
 
     Private Sub ToolStripButton_odznacitvse_Click(sender As Object, e As EventArgs) Handles ToolStripButton_odznacitvse.Click
-        Dim bChangeState As Boolean = True
         For i As Integer = 0 To CheckedListBox1.Items.Count - 1 Step 1
             CheckedListBox1.SetItemChecked(i, False)
         Next
@@ -339,8 +338,7 @@ Public Class Checklist
             End If
             Try
                 ' RenameFile takes only the new file name, not a path. Both files follow the new
-                ' name. A missing _set file, which exists only once a threshold is chosen, makes
-                ' the second rename throw, and the error is ignored.
+                ' name. A missing _set file makes the second rename throw, and the error is ignored.
                 My.Computer.FileSystem.RenameFile(aktualni_database_cesta & "/Checklist/" & ListBox1.SelectedItem & ".od3", zmenene & ".od3")
                 My.Computer.FileSystem.RenameFile(aktualni_database_cesta & "/Checklist/" & ListBox1.SelectedItem & "_set.od3", zmenene & "_set.od3")
             Catch
@@ -360,7 +358,8 @@ Public Class Checklist
         If Result = DialogResult.Yes Then
             Try
                 ' Both the list file and the threshold file of the strategy are deleted. A failure
-                ' in either is ignored, and the entry is still removed from the list.
+                ' is ignored (the threshold file stays when the list file fails), and the entry is
+                ' still removed from the list.
                 My.Computer.FileSystem.DeleteFile(aktualni_database_cesta & "/Checklist/" & ListBox1.SelectedItem & ".od3")
                 My.Computer.FileSystem.DeleteFile(aktualni_database_cesta & "/Checklist/" & ListBox1.SelectedItem & "_set.od3")
             Catch
