@@ -4,7 +4,7 @@ Module Module_Nahled
     ''' </summary>
     Sub Nahled()
 
-        ' An empty column 22 makes the Replace call throw, and the Catch skips the check.
+        ' A column 22 without a value (Nothing) makes the Replace call throw, and the Catch skips the check.
         Try
             If UCase(Main.DataGridView1.Rows(Main.DataGridView1.CurrentRow.Index).Cells(22).Value.replace(" ", "")) = "PEPAVOMACKA" Then
                 Main.TabControl_hlavni.TabPages.Add(Main.TabControl2.TabPages(Main.TabPage_easteregg.Name))
@@ -27,20 +27,18 @@ Module Module_Nahled
         Dim FLP As New FlowLayoutPanel With {.Name = "FLP", .Dock = DockStyle.Fill, .FlowDirection = FlowDirection.TopDown}
         show.Controls.Add(FLP)
         For i As Integer = 0 To Interest_columns.Length - 1
-            ' A new array is made on each pass, and only element i is used.
-            Dim radky As Label() = New Label(i) {}
-            radky(i) = New Label()
-            radky(i).AutoSize = True
-            radky(i).Text = Main.DataGridView1.Columns(Interest_columns(i)).HeaderText + ": " & Main.DataGridView1.Rows(Main.DataGridView1.CurrentRow.Index).Cells(Interest_columns(i)).Value
+            Dim radek As New Label()
+            radek.AutoSize = True
+            radek.Text = Main.DataGridView1.Columns(Interest_columns(i)).HeaderText + ": " & Main.DataGridView1.Rows(Main.DataGridView1.CurrentRow.Index).Cells(Interest_columns(i)).Value
             ' Columns hidden in the grid stay hidden in the window.
-            radky(i).Visible = Main.DataGridView1.Columns(Interest_columns(i)).Visible
+            radek.Visible = Main.DataGridView1.Columns(Interest_columns(i)).Visible
             ' Column 21 gets the currency from mena appended.
             If Interest_columns(i) = 21 Then
-                radky(i).Text += Space(1) + mena
+                radek.Text += Space(1) + mena
             End If
 
 
-            FLP.Controls.Add(radky(i))
+            FLP.Controls.Add(radek)
 
         Next
     End Sub
