@@ -3,13 +3,10 @@ using System;
 namespace Obchdní_deník_3_Viewer
 {
     /// <summary>
-    /// Stateless helper; the constructor does no setup.
+    /// Stateless helper.
     /// </summary>
     public class Funkce
     {
-        public Funkce()
-        {
-        }
         /// <summary>
         /// Maps an instrument symbol to a flag icon number by prefix only, so just the first part
         /// of the symbol decides the flag. Null input throws on ToLower. Unmatched symbols,
@@ -19,20 +16,21 @@ namespace Obchdní_deník_3_Viewer
         {
 
             // ToLower uses the current culture, so prefix matching depends on it. Under Turkish
-            // casing, for example, "USDCHF" does not lower to "usdchf".
+            // casing, for example, "SILVER" lowers to "sılver" and gives 2, not 16.
             instrument = instrument.ToLower();
 
-            // The branches are tried in order and the first match wins. "EURUSD" gives 6, not 12,
-            // and "USDJPY" gives 12, not 8. Any new prefix must be placed with that order in mind.
-            if (instrument.StartsWith("usd") | instrument.StartsWith("dow") | instrument.StartsWith("nsdq") | instrument.StartsWith("sp") | instrument.StartsWith("us500") | instrument.StartsWith("us30") | instrument.StartsWith("us100") | instrument.StartsWith("us.500") | instrument.StartsWith("us.30") | instrument.StartsWith("us.100") )
+            // Only the start of the symbol counts: "EURUSD" gives 6, not 12, and "USDJPY" gives 12,
+            // not 8. The first matching branch wins, so a new prefix that overlaps another must be
+            // placed with that order in mind.
+            if (instrument.StartsWith("usd") || instrument.StartsWith("dow") || instrument.StartsWith("nsdq") || instrument.StartsWith("sp") || instrument.StartsWith("us500") || instrument.StartsWith("us30") || instrument.StartsWith("us100") || instrument.StartsWith("us.500") || instrument.StartsWith("us.30") || instrument.StartsWith("us.100") )
             {
                 return 12; //USA
             }
-            else if (instrument.StartsWith("eur") | instrument.StartsWith("stox"))
+            else if (instrument.StartsWith("eur") || instrument.StartsWith("stox"))
             {
                 return 6; //Eurozone
             }
-            else if (instrument.StartsWith("gbp") | instrument.StartsWith("ftse"))
+            else if (instrument.StartsWith("gbp") || instrument.StartsWith("ftse"))
             {
                 return 7; //UK
             }
@@ -52,19 +50,19 @@ namespace Obchdní_deník_3_Viewer
             {
                 return 13; //Switzerland
             }
-            else if (instrument.StartsWith("dax") | instrument.StartsWith("de30") | instrument.StartsWith("de.30"))
+            else if (instrument.StartsWith("dax") || instrument.StartsWith("de30") || instrument.StartsWith("de.30"))
             {
                 return 14; //Germany
             }
-            else if (instrument.StartsWith("xau") | instrument.StartsWith("gold"))
+            else if (instrument.StartsWith("xau") || instrument.StartsWith("gold"))
             {
                 return 15; //Gold
             }
-            else if (instrument.StartsWith("oil") | instrument.StartsWith("wti") | instrument.StartsWith("cl") | instrument.StartsWith("brent") | instrument.StartsWith("crude"))
+            else if (instrument.StartsWith("oil") || instrument.StartsWith("wti") || instrument.StartsWith("cl") || instrument.StartsWith("brent") || instrument.StartsWith("crude"))
             {
                 return 17; //WTI Crude Oil
             }
-            else if (instrument.StartsWith("xag") | instrument.StartsWith("silver"))
+            else if (instrument.StartsWith("xag") || instrument.StartsWith("silver"))
             {
                 return 16; //Silver
             }

@@ -7,8 +7,6 @@ namespace Obchdní_deník_3_Viewer.My {
         private static bool addedHandler;
         private static MySettings defaultInstance = ((MySettings)(global::System.Configuration.ApplicationSettingsBase.Synchronized(new MySettings())));
         private static object addedHandlerLockObject = new object();
-        public MySettings() {
-        }
         [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
         [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Advanced)]
         private static void AutoSaveSettings(global::System.Object sender, global::System.EventArgs e) {
@@ -18,18 +16,11 @@ namespace Obchdní_deník_3_Viewer.My {
         }
         public static MySettings Default {
             get {
-                if ((addedHandler == false)) {
-                    object objectValue = addedHandlerLockObject;
-                    bool lockTaken = default(bool);
-                    try {
-                        global::System.Threading.Monitor.Enter(objectValue, ref lockTaken);
-                        if ((addedHandler == false)) {
+                if (!addedHandler) {
+                    lock (addedHandlerLockObject) {
+                        if (!addedHandler) {
                             My.MyProject.Application.Shutdown += new global::Microsoft.VisualBasic.ApplicationServices.ShutdownEventHandler(MySettings.AutoSaveSettings);
                             addedHandler = true;
-                        }
-                    } finally {
-                        if (lockTaken) {
-                            global::System.Threading.Monitor.Exit(objectValue);
                         }
                     }
                 }
