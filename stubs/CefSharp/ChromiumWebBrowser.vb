@@ -11,11 +11,6 @@ Namespace CefSharp.WinForms
             ResizeRedraw = True
         End Sub
 
-        Public Sub New(address As String)
-            Me.New()
-            Load(address)
-        End Sub
-
         Public ReadOnly Property Address As String
             Get
                 Return _address

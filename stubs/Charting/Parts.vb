@@ -4,49 +4,24 @@
 Namespace System.Windows.Forms.DataVisualization.Charting
 
     Public Enum SeriesChartType
-        Point
         Line
-        Spline
-        StepLine
-        Bar
         Column
-        Area
         Pie
-        Doughnut
-    End Enum
-
-    Public Enum ChartColorPalette
-        None
-        Bright
-        Grayscale
-        Excel
-        Light
-        Pastel
-        EarthTones
-        SemiTransparent
-        Berry
-        Chocolate
-        Fire
-        SeaGreen
-        BrightPastel
     End Enum
 
     Public Class Axis
         Public Property Minimum As Double = Double.NaN
         Public Property Title As String = ""
-        Public Property Interval As Double
     End Class
 
     Public Class ChartArea
         Public Property Name As String = ""
         Public Property AxisX As New Axis
         Public Property AxisY As New Axis
-        Public Property BackColor As Color = Color.Empty
     End Class
 
     Public Class Legend
         Public Property Name As String = ""
-        Public Property Enabled As Boolean = True
     End Class
 
     Public Class DataPoint
@@ -64,8 +39,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public Property ChartType As SeriesChartType = SeriesChartType.Column
         Public Property IsVisibleInLegend As Boolean = True
         Public Property YValuesPerPoint As Integer = 1
-        Public Property Color As Color = Color.Empty
-        Public Property IsValueShownAsLabel As Boolean
         Public ReadOnly Property Points As DataPointCollection
 
         Public Sub New()
@@ -108,12 +81,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
     Public Class ChartAreaCollection
         Inherits Collection(Of ChartArea)
-
-        Default Public Overloads ReadOnly Property Item(name As String) As ChartArea
-            Get
-                Return Me.First(Function(a) a.Name = name)
-            End Get
-        End Property
     End Class
 
     Public Class LegendCollection
@@ -128,12 +95,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Friend Sub New(chart As Chart)
             _chart = chart
         End Sub
-
-        Default Public Overloads ReadOnly Property Item(name As String) As Series
-            Get
-                Return Me.First(Function(s) s.Name = name)
-            End Get
-        End Property
 
         Protected Overrides Sub InsertItem(index As Integer, item As Series)
             item.Owner = _chart

@@ -60,7 +60,7 @@ static void free_lines(lines_t *l)
     free(l->items);
 }
 
-/* Section name of a "[name]" line, or NULL. */
+/* Whether a line is a "[section]" header; given a name, whether it is that section. */
 static int is_section(const char *line, const char *name)
 {
     char *copy = strdup(line), *t = trim(copy), *end;
