@@ -1,6 +1,6 @@
 ''' <summary>
-''' B1 and B2 through the updater's own window against the stand-in update server (stubs/update-server),
-''' reached through http_proxy as in the README; B3's MyExtract on a zip made here.
+''' Checking and downloading through the updater's own window against the stand-in update server (stubs/update-server),
+''' reached through http_proxy as in the README; installing with MyExtract on a zip made here.
 ''' </summary>
 Public Class UpdaterTests
     Private ReadOnly slozka As String = Path.GetDirectoryName(GetType(UpdaterTests).Assembly.Location)

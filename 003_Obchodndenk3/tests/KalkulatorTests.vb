@@ -3,10 +3,9 @@
 ''' </summary>
 Public Class KalkulatorTests
 
-    Private Shared Function Otevrit(Optional zalozka As TabPage = Nothing) As Kalkulator
+    Private Shared Function Otevrit() As Kalkulator
         Dim f As New Kalkulator
         f.Show()
-        If zalozka IsNot Nothing Then f.TabControl1.SelectedTab = zalozka
         Return f
     End Function
 
