@@ -55,34 +55,34 @@ Module Module_prikazy
             ' Without this, "1,5" would read as 1.
             If Val(Replace(Main.DataGridView1.Rows.Item(radek).Cells(10).Value, ",", ".")) = 0 Or vynutit Then
                 Try
-                    Dim vstup As Double = Val(Main.DataGridView1.Rows.Item(radek).Cells(9).Value.replace(",", "."))
-                    Dim konc As Double
+                    Dim vystup As Double = Val(Main.DataGridView1.Rows.Item(radek).Cells(9).Value.replace(",", "."))
+                    Dim otevreni As Double
                     If Main.DataGridView1.Rows.Item(radek).Cells(12).Value = Nothing Then
-                        konc = Val(Main.DataGridView1.Rows.Item(radek).Cells(7).Value.Replace(",", "."))
+                        otevreni = Val(Main.DataGridView1.Rows.Item(radek).Cells(7).Value.Replace(",", "."))
                     Else
-                        konc = Val(Main.DataGridView1.Rows.Item(radek).Cells(12).Value.Replace(",", "."))
+                        otevreni = Val(Main.DataGridView1.Rows.Item(radek).Cells(12).Value.Replace(",", "."))
                     End If
-                    ' Example: konc 1.2000, vstup 1.1950, cell 8 1.2100 gives 0.005 / -0.01 =
-                    ' -0.5, stored as 0.5. When konc equals cell 8 the Double result is Infinity
+                    ' Example: otevreni 1.2000, vystup 1.1950, cell 8 1.2100 gives 0.005 / -0.01 =
+                    ' -0.5, stored as 0.5. When otevreni equals cell 8 the Double result is Infinity
                     ' or NaN, CDec throws, and the catch leaves the cell unchanged.
-                    Dim slucovani As Double = (konc - vstup) / (konc - Val(Main.DataGridView1.Rows.Item(radek).Cells(8).Value.Replace(",", ".")))
-                    Main.DataGridView1.Rows.Item(radek).Cells(10).Value = -CDec(Math.Round(slucovani, 2))
-                    writeIni(aktualni_database_cesta & "/Database.od3", Main.DataGridView1.Rows.Item(radek).Cells(0).Value, sloupce_ini(10), -CDec(Math.Round(slucovani, 2)))
+                    Dim rrr As Double = (otevreni - vystup) / (otevreni - Val(Main.DataGridView1.Rows.Item(radek).Cells(8).Value.Replace(",", ".")))
+                    Main.DataGridView1.Rows.Item(radek).Cells(10).Value = -CDec(Math.Round(rrr, 2))
+                    writeIni(aktualni_database_cesta & "/Database.od3", Main.DataGridView1.Rows.Item(radek).Cells(0).Value, sloupce_ini(10), -CDec(Math.Round(rrr, 2)))
                 Catch : End Try
             End If
-            ' Same formula as above, but with cell 14 as vstup and the result in cell 36.
+            ' Same formula as above, but with cell 14 as vystup and the result in cell 36.
             If Val(Replace(Main.DataGridView1.Rows.Item(radek).Cells(36).Value, ",", ".")) = 0 Or vynutit Then
                 Try
-                    Dim vstup As Double = Val(Main.DataGridView1.Rows.Item(radek).Cells(14).Value.Replace(",", "."))
-                    Dim konc As Double
+                    Dim vystup As Double = Val(Main.DataGridView1.Rows.Item(radek).Cells(14).Value.Replace(",", "."))
+                    Dim otevreni As Double
                     If Main.DataGridView1.Rows.Item(radek).Cells(12).Value = Nothing Then
-                        konc = Val(Main.DataGridView1.Rows.Item(radek).Cells(7).Value.Replace(",", "."))
+                        otevreni = Val(Main.DataGridView1.Rows.Item(radek).Cells(7).Value.Replace(",", "."))
                     Else
-                        konc = Val(Main.DataGridView1.Rows.Item(radek).Cells(12).Value.Replace(",", "."))
+                        otevreni = Val(Main.DataGridView1.Rows.Item(radek).Cells(12).Value.Replace(",", "."))
                     End If
-                    Dim slucovani_doplnek As Double = (konc - vstup) / (konc - Val(Main.DataGridView1.Rows.Item(radek).Cells(8).Value.Replace(",", ".")))
-                    Main.DataGridView1.Rows.Item(radek).Cells(36).Value = -CDec(Math.Round(slucovani_doplnek, 2))
-                    writeIni(aktualni_database_cesta & "/Database.od3", Main.DataGridView1.Rows.Item(radek).Cells(0).Value, sloupce_ini(36), -CDec(Math.Round(slucovani_doplnek, 2)))
+                    Dim rrrz As Double = (otevreni - vystup) / (otevreni - Val(Main.DataGridView1.Rows.Item(radek).Cells(8).Value.Replace(",", ".")))
+                    Main.DataGridView1.Rows.Item(radek).Cells(36).Value = -CDec(Math.Round(rrrz, 2))
+                    writeIni(aktualni_database_cesta & "/Database.od3", Main.DataGridView1.Rows.Item(radek).Cells(0).Value, sloupce_ini(36), -CDec(Math.Round(rrrz, 2)))
                 Catch : End Try
             End If
 
@@ -112,15 +112,15 @@ Module Module_prikazy
         For radek = 0 To Main.DataGridView1.Rows.Count - 2
             If Val(Replace(Main.DataGridView1.Rows.Item(radek).Cells(10).Value, ",", ".")) = 0 Or vynutit Then
                 Try
-                    Dim vstup As Double = Val(Main.DataGridView1.Rows.Item(radek).Cells(9).Value.replace(",", "."))
-                    Dim konc As Double
+                    Dim vystup As Double = Val(Main.DataGridView1.Rows.Item(radek).Cells(9).Value.replace(",", "."))
+                    Dim otevreni As Double
                     If Main.DataGridView1.Rows.Item(radek).Cells(12).Value = Nothing Then
-                        konc = Val(Main.DataGridView1.Rows.Item(radek).Cells(7).Value.Replace(",", "."))
+                        otevreni = Val(Main.DataGridView1.Rows.Item(radek).Cells(7).Value.Replace(",", "."))
                     Else
-                        konc = Val(Main.DataGridView1.Rows.Item(radek).Cells(12).Value.Replace(",", "."))
+                        otevreni = Val(Main.DataGridView1.Rows.Item(radek).Cells(12).Value.Replace(",", "."))
                     End If
-                    Dim slucovani As Double = (konc - vstup) / (konc - Val(Main.DataGridView1.Rows.Item(radek).Cells(8).Value.Replace(",", ".")))
-                    Main.DataGridView1.Rows.Item(radek).Cells(10).Value = -CDec(Math.Round(slucovani, 2))
+                    Dim rrr As Double = (otevreni - vystup) / (otevreni - Val(Main.DataGridView1.Rows.Item(radek).Cells(8).Value.Replace(",", ".")))
+                    Main.DataGridView1.Rows.Item(radek).Cells(10).Value = -CDec(Math.Round(rrr, 2))
                     ' Here the stored text is the cell value after conversion, not the computed
                     ' number.
                     writeIni(aktualni_database_cesta & "/Database.od3", Main.DataGridView1.Rows.Item(radek).Cells(0).Value, sloupce_ini(10), CStr(Main.DataGridView1.Rows.Item(radek).Cells(10).Value))
@@ -128,15 +128,15 @@ Module Module_prikazy
             End If
             If Val(Replace(Main.DataGridView1.Rows.Item(radek).Cells(36).Value, ",", ".")) = 0 Or vynutit Then
                 Try
-                    Dim vstup As Double = Val(Main.DataGridView1.Rows.Item(radek).Cells(14).Value.Replace(",", "."))
-                    Dim konc As Double
+                    Dim vystup As Double = Val(Main.DataGridView1.Rows.Item(radek).Cells(14).Value.Replace(",", "."))
+                    Dim otevreni As Double
                     If Main.DataGridView1.Rows.Item(radek).Cells(12).Value = Nothing Then
-                        konc = Val(Main.DataGridView1.Rows.Item(radek).Cells(7).Value.Replace(",", "."))
+                        otevreni = Val(Main.DataGridView1.Rows.Item(radek).Cells(7).Value.Replace(",", "."))
                     Else
-                        konc = Val(Main.DataGridView1.Rows.Item(radek).Cells(12).Value.Replace(",", "."))
+                        otevreni = Val(Main.DataGridView1.Rows.Item(radek).Cells(12).Value.Replace(",", "."))
                     End If
-                    Dim slucovani_doplnek As Double = (konc - vstup) / (konc - Val(Main.DataGridView1.Rows.Item(radek).Cells(8).Value.Replace(",", ".")))
-                    Main.DataGridView1.Rows.Item(radek).Cells(36).Value = -CDec(Math.Round(slucovani_doplnek, 2))
+                    Dim rrrz As Double = (otevreni - vystup) / (otevreni - Val(Main.DataGridView1.Rows.Item(radek).Cells(8).Value.Replace(",", ".")))
+                    Main.DataGridView1.Rows.Item(radek).Cells(36).Value = -CDec(Math.Round(rrrz, 2))
                     writeIni(aktualni_database_cesta & "/Database.od3", Main.DataGridView1.Rows.Item(radek).Cells(0).Value, sloupce_ini(36), CStr(Main.DataGridView1.Rows.Item(radek).Cells(36).Value))
                 Catch : End Try
             End If
@@ -214,13 +214,13 @@ Module Module_prikazy
         ' row is touched.
         Dim hledani As String = Main.HledatToolStripTextBox.Text.Substring(8)
         For radek = 0 To Main.DataGridView1.Rows.Count - 2
-            Dim sufix As String = Main.DataGridView1.Rows.Item(radek).Cells(3).Value
+            Dim instrument As String = Main.DataGridView1.Rows.Item(radek).Cells(3).Value
             Try
                 ' If the instrument is shorter than the suffix or the cell is empty, this throws
                 ' and the row is skipped. An empty suffix matches every row and writes it back
                 ' unchanged.
-                If sufix.Substring(sufix.Length - hledani.Length) = hledani Then
-                    Dim hodnota As String = sufix.Substring(0, sufix.Length - hledani.Length)
+                If instrument.Substring(instrument.Length - hledani.Length) = hledani Then
+                    Dim hodnota As String = instrument.Substring(0, instrument.Length - hledani.Length)
                     Main.DataGridView1.Rows.Item(radek).Cells(3).Value = hodnota
                     writeIni(aktualni_database_cesta & "/Database.od3", Main.DataGridView1.Rows.Item(radek).Cells(0).Value, "Instrument", hodnota)
                 End If
@@ -231,12 +231,12 @@ Module Module_prikazy
     Public Sub prefix()
         Dim hledani As String = Main.HledatToolStripTextBox.Text.Substring(8)
         For radek = 0 To Main.DataGridView1.Rows.Count - 2
-            Dim prefix As String = Main.DataGridView1.Rows.Item(radek).Cells(3).Value
+            Dim instrument As String = Main.DataGridView1.Rows.Item(radek).Cells(3).Value
             Try
                 ' If the instrument is shorter than the prefix or the cell is empty, this throws
                 ' and the row is skipped.
-                If prefix.Substring(0, hledani.Length) = hledani Then
-                    Dim hodnota As String = prefix.Substring(hledani.Length)
+                If instrument.Substring(0, hledani.Length) = hledani Then
+                    Dim hodnota As String = instrument.Substring(hledani.Length)
                     Main.DataGridView1.Rows.Item(radek).Cells(3).Value = hodnota
                     writeIni(aktualni_database_cesta & "/Database.od3", Main.DataGridView1.Rows.Item(radek).Cells(0).Value, "Instrument", hodnota)
                 End If
