@@ -20,8 +20,7 @@ Module Module_Main
     ''' </summary>
     Public sloupce_ini As String() = {"ID", "Graf", "Detaily", "Instrument", "TF", "Typpokynu", "Caszadaniprikazu", "Cenaprikazu", "SL", "TP", "RRR", "Casotevreni", "Cenaotevreni", "Casuzavreni", "Cenauzavreni", "Lot", "Caszrusenipokynu", "Pips", "Komise", "Swap", "Zisk", "Vyslednyzisk", "Tag", "Poznamka", "Vlastni1", "Vlastni2", "Vlastni3", "Vlastni4", "Vlastni5", "Vlastni6", "Link", "Zhodnoceni", "na", "MFE", "MAE", "na", "RRRz"}
     ''' <summary>
-    ''' Fifteen colours for the instrument labels. The wrap at 15 in main_barva_scitani_ceny assumes
-    ''' exactly this many entries.
+    ''' Fifteen colours for the instrument labels, used in turn by main_barva_scitani_ceny.
     ''' </summary>
     Private BrightPastel() As Color = {Color.FromArgb(65, 140, 240), Color.FromArgb(252, 180, 65), Color.FromArgb(224, 64, 10), Color.FromArgb(5, 100, 146), Color.FromArgb(191, 191, 191), Color.FromArgb(26, 59, 105), Color.FromArgb(255, 227, 130), Color.FromArgb(18, 156, 221), Color.FromArgb(202, 107, 75), Color.FromArgb(0, 92, 219), Color.FromArgb(243, 210, 136), Color.FromArgb(80, 99, 129), Color.FromArgb(241, 185, 168), Color.FromArgb(224, 131, 10), Color.FromArgb(120, 147, 190)}
     Public sloupce_vlozit(36) As String
@@ -489,7 +488,7 @@ Module Module_Main
         Dim buf_zisky_array(Main.DataGridView1.Rows.Count - 1) As Double
 
 
-        For RamecCyklu As Integer = 0 To 14 Step 1 'nulovani casovych ramcu
+        For RamecCyklu As Integer = 0 To kolik_casovych_ramcu_pole.Length - 1 Step 1 'nulovani casovych ramcu
             kolik_casovych_ramcu_pole(RamecCyklu) = 0
         Next
         ' Starts at -1 and grows by one per visible row, so 10 visible rows end as 9.
@@ -985,8 +984,7 @@ Module Module_Main
 
             AddHandler Button_instrumenty.Click, AddressOf Instrumenty_click
             vlozit_barvy_cil_instrumentu += 1
-            ' Wraps at the length of BrightPastel.
-            If vlozit_barvy_cil_instrumentu = 15 Then vlozit_barvy_cil_instrumentu = 0
+            If vlozit_barvy_cil_instrumentu = BrightPastel.Length Then vlozit_barvy_cil_instrumentu = 0
         Next
     End Sub
 
