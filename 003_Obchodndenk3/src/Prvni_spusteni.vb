@@ -2,9 +2,8 @@ Imports System.IO
 
 Module Prvni_spusteni
     Sub Kopirovat_nove_soubory()
-        ' This parses as (version = stored) = False, so the pages are rewritten whenever the
-        ' stored version differs or is absent.
-        If My.Application.Info.Version.ToString = ReadIni(Application.StartupPath & "/Data.od3", "Settings", "Verze", "") = False Then
+        ' The pages are rewritten whenever the stored version differs or is absent.
+        If My.Application.Info.Version.ToString <> ReadIni(Application.StartupPath & "/Data.od3", "Settings", "Verze", "") Then
             File.WriteAllBytes(Application.StartupPath & "\EcoCal.htm", My.Resources.EcoCal)
             File.WriteAllBytes(Application.StartupPath & "\EcoInv.htm", My.Resources.EcoInv)
             File.WriteAllBytes(Application.StartupPath & "\EcoMQL.htm", My.Resources.EcoMQL)
