@@ -34,7 +34,7 @@ Module Module_Main
     ''' <summary>
     ''' Only the major version number is included, e.g. "&lt;product&gt; 3".
     ''' </summary>
-    Public Verze = My.Application.Info.ProductName.ToString & " " & My.Application.Info.Version.Major.ToString 'verze obchodniho denniku
+    Public Verze = My.Application.Info.ProductName & " " & My.Application.Info.Version.Major.ToString 'verze obchodniho denniku
     ''' <summary>
     ''' Defaults passed to ReadIni are strings. ReadIni returns the default when Data.od3 or the key
     ''' is missing.
@@ -214,7 +214,7 @@ Module Module_Main
             writeIni(aktualni_database_cesta & "/Database.od3", "Interface", sloupce_ini(23) & "_column_nazev", ReadIni(aktualni_database_cesta & "/Database.od3", "Interface", sloupce_ini(23) & "1_column_nazev", Main.DataGridView1.Columns(23).HeaderText))
         End If
 
-        For i = 0 To CInt(sloupce_ini.Length - 1)
+        For i = 0 To sloupce_ini.Length - 1
             If i = 32 Or i = 35 Then
             Else
                 ' The default True makes columns without a stored setting visible. Stored text
@@ -971,7 +971,7 @@ Module Module_Main
             Button_instrumenty.Name = "Button_instrumenty" & i
             ' The tag carries the instrument name that Instrumenty_click passes on as the filter
             ' value.
-            Button_instrumenty.Tag = CStr(uniqueArray(i))
+            Button_instrumenty.Tag = uniqueArray(i)
             Button_instrumenty.BackColor = BrightPastel(vlozit_barvy_cil_instrumentu)
             Button_instrumenty.LinkColor = Color.Black
             Button_instrumenty.LinkBehavior = LinkBehavior.NeverUnderline
